@@ -126,19 +126,27 @@ Partial Public Class Gauge
     End Property
     Dim _BackColorLabel As Color
 
-    <Category("Label"), DisplayName("LocationLabel"), Description("Координаты левого верхнего угла")> ReadOnly Property LocationLabel() As Point
+    <Category("Label"), DisplayName("LocationLabel"), Description("Координаты левого верхнего угла")> Property LocationLabel() As Point
+        Set(ByVal Value As Point)
+            _LocationLabel = Value
+            Label.Location = Value
+        End Set
         Get
             LocationLabel = _LocationLabel
         End Get
     End Property
-    Dim _LocationLabel As Point
+    Dim _LocationLabel As Point = New Point(62, 127)
 
-    <Category("Label"), DisplayName("SizeLabel"), Description("Размеры")> ReadOnly Property SizeLabel() As Size
+    <Category("Label"), DisplayName("SizeLabel"), Description("Размеры")> Property SizeLabel() As Size
+        Set(ByVal Value As Size)
+            _SizeLabel = Value
+            Label.Size = Value
+        End Set
         Get
             SizeLabel = _SizeLabel
         End Get
     End Property
-    Dim _SizeLabel As Size
+    Dim _SizeLabel As Size = New Size(26, 15)
 
 #End Region
 
@@ -221,7 +229,7 @@ Partial Public Class Gauge
             End If
         End Set
     End Property
-    Dim _StepValue As Integer
+    Dim _StepValue As Integer = 1
 
     Dim _Value As Double
 
@@ -503,10 +511,10 @@ Partial Public Class Gauge
             End If
         End Set
     End Property
-    Dim _ScaleInterval As Double
+    Dim _ScaleInterval As Double = 10
 
     Dim min As Integer
-    Dim max As Integer
+    Dim max As Integer = 100
 
     <Category("GaugeScale"), Description("Максимальное значение")> Property ScaleMax() As Integer
         Get
@@ -852,7 +860,7 @@ Partial Public Class Gauge
     ''' </summary>
     Dim AngleAnimation As Integer
     Dim IsMouseMove_ As Boolean
-    Dim GaugeSizeFont As Single
+    Dim GaugeSizeFont As Single = 10
     Dim tmpObj As Object
 
 #End Region
@@ -881,11 +889,11 @@ Partial Public Class Gauge
         g.SmoothingMode = SmoothingMode
     End Sub
 
-    Private Sub Gauge2_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Gauge2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         If Not InMouseEnter Then KnobInitial()
     End Sub
 
-    Private Sub Gauge2_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Gauge2_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Resize
         ' Keeps the control square. If the width differs from oldSizeW the height follows it,
         ' otherwise the width follows the height.
         If Me.Width <> Me.Height Then
@@ -899,7 +907,7 @@ Partial Public Class Gauge
         Draw_text()
     End Sub
 
-    Private Sub Gauge2_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub Gauge2_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         '---------------------------------------------------------------------
         create_bkGd(e.Graphics)
         DrawScale(e.Graphics)
@@ -919,6 +927,117 @@ Partial Public Class Gauge
             e.Graphics.DrawString("password", _Font_Calc, Drawing.Brushes.Red, (Me.Width / 2) - (myRect.Width / 2) - (myRect.X) - myRect.X - myRect.X - myRect.X, (Me.Height / 2) - (myRect.Height / 2) - (myRect.Y) - myRect.Y)
         End If
     End Sub
+
+#Region "Knob"
+
+    ''' <summary>
+    ''' Scales the fonts against the designer size of 150, keeps the knob centred and lays the
+    ''' label out from LocationLabel and SizeLabel at that scale.
+    ''' </summary>
+    Private Sub Draw_text()
+        myKOEF = Me.Width / 150
+        Knob.Location = New Point((Me.Width - Knob.Width) / 2, (Me.Height - Knob.Height) / 2)
+        Label.Location = New Point(_LocationLabel.X * myKOEF, _LocationLabel.Y * myKOEF)
+        Label.Size = New Size(_SizeLabel.Width * myKOEF, _SizeLabel.Height * myKOEF)
+    End Sub
+
+    ''' <summary>
+    ''' Brush for the knob, the cap and the marker. Center runs from Color2 in the middle to Color1
+    ''' at the edge, GradationsGray is Vertical in the grey of each colour.
+    ''' </summary>
+    Private Function GradientBrush(ByVal path As Drawing2D.GraphicsPath, ByVal style As myGradientStyle, ByVal color1 As Color, ByVal color2 As Color) As Brush
+        Dim r As RectangleF = path.GetBounds
+        Select Case style
+            Case myGradientStyle.Center
+                Dim b As New Drawing2D.PathGradientBrush(path)
+                b.CenterColor = color2
+                b.SurroundColors = New Color() {color1}
+                Return b
+            Case myGradientStyle.Horizontal
+                Dim b As New Drawing2D.LinearGradientBrush(r, color1, color2, Drawing2D.LinearGradientMode.Horizontal)
+                b.GammaCorrection = gamaSwitch
+                Return b
+            Case myGradientStyle.GradationsGray
+                Dim g1 As Integer = (CInt(color1.R) + color1.G + color1.B) \ 3
+                Dim g2 As Integer = (CInt(color2.R) + color2.G + color2.B) \ 3
+                color1 = Color.FromArgb(color1.A, g1, g1, g1)
+                color2 = Color.FromArgb(color2.A, g2, g2, g2)
+        End Select
+        Dim v As New Drawing2D.LinearGradientBrush(r, color1, color2, Drawing2D.LinearGradientMode.Vertical)
+        v.GammaCorrection = gamaSwitch
+        Return v
+    End Function
+
+    Private Sub create_Knob(ByVal G As Graphics)
+        SetQualitySettings(G)
+        Dim d As Integer = Knob.Width
+        Dim knobPath As New Drawing2D.GraphicsPath
+        knobPath.AddEllipse(0, 0, d - 1, d - 1)
+        ' Clipping the picture box to the circle lets the scale show at the corners.
+        If Knob.Region Is Nothing OrElse Not Knob.Region.GetBounds(G).Size.Equals(New SizeF(d, d)) Then
+            Dim clip As New Drawing2D.GraphicsPath
+            clip.AddEllipse(0, 0, d, d)
+            Knob.Region = New Region(clip)
+        End If
+        If KnobVisibleStyle <> myKnobVisibleStyle.Cap Then
+            G.FillPath(GradientBrush(knobPath, KnobGradientStyle, GradientColor1, GradientColor2), knobPath)
+            ' Style1 adds a bevel: an inner ring at nine tenths with the gradient reversed.
+            If KnobStyle = myKnobStyle.Style1 Then
+                Dim bevel As New Drawing2D.GraphicsPath
+                bevel.AddEllipse(d * 0.05F, d * 0.05F, d * 0.9F - 1, d * 0.9F - 1)
+                G.FillPath(GradientBrush(bevel, KnobGradientStyle, GradientColor2, GradientColor1), bevel)
+            End If
+            If KnobDrawContur Then G.DrawPath(New Pen(KnobDrawColor), knobPath)
+        End If
+        If KnobVisibleStyle <> myKnobVisibleStyle.Knob And CapRadius > 0 Then
+            Dim c As Single = d / 2
+            Dim capPath As New Drawing2D.GraphicsPath
+            capPath.AddEllipse(c - CapRadius, c - CapRadius, CapRadius * 2, CapRadius * 2)
+            G.FillPath(GradientBrush(capPath, CapGradientStyle, GradientColor2, GradientColor1), capPath)
+            Dim glint As New SolidBrush(Color.FromArgb(60, Color.White))
+            If CapReflection = myCapReflection.Blik Then
+                G.FillEllipse(glint, c - CapRadius * 0.7F, c - CapRadius * 0.8F, CapRadius * 0.9F, CapRadius * 0.6F)
+            Else
+                G.DrawEllipse(New Pen(glint, 2), c - CapRadius + 2, c - CapRadius + 2, CapRadius * 2 - 4, CapRadius * 2 - 4)
+            End If
+        End If
+        create_Marker(G, d)
+    End Sub
+
+    ''' <summary>
+    ''' The marker is built upright around (0, 0), pointing down, then turned by DefAngle and
+    ''' moved MarkerPosition from the centre: at 0 it points down, at 90 left, at 180 up.
+    ''' </summary>
+    Private Sub create_Marker(ByVal G As Graphics, ByVal d As Integer)
+        If MarkerWidth <= 0 Or MarkerHeight <= 0 Then Exit Sub
+        Dim w As Single = MarkerWidth / 2
+        Dim h As Single = MarkerHeight / 2
+        Dim markerPath As New Drawing2D.GraphicsPath
+        Select Case MarkerStyle
+            Case myMarkerStyle.Circle
+                markerPath.AddEllipse(-w, -h, w * 2, h * 2)
+            Case myMarkerStyle.Diamond
+                markerPath.AddPolygon(New PointF() {New PointF(0, -h), New PointF(w, 0), New PointF(0, h), New PointF(-w, 0)})
+            Case myMarkerStyle.Style1
+                markerPath.AddPolygon(New PointF() {New PointF(-w, -h), New PointF(w, -h), New PointF(0, h)})
+        End Select
+        Dim color1 As Color = MarkerColor1
+        Dim color2 As Color = MarkerColor2
+        If MarkerLight And MouseEnterControl Then
+            color1 = MarkerLightColor1
+            color2 = MarkerLightColor2
+        End If
+        Dim a As Double = DefAngle * Math.PI / 180
+        Dim m As New Drawing2D.Matrix
+        m.Translate(d / 2 - MarkerPosition * Math.Sin(a), d / 2 + MarkerPosition * Math.Cos(a))
+        m.Rotate(DefAngle)
+        G.Transform = m
+        G.FillPath(GradientBrush(markerPath, MarkerGradientStyle, color1, color2), markerPath)
+        If MarkerStyle = myMarkerStyle.Style1 Then G.DrawPath(New Pen(color2), markerPath)
+        G.ResetTransform()
+    End Sub
+
+#End Region
 
 #Region "DrawInner Gradient"
 

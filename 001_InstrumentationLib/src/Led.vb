@@ -117,11 +117,9 @@ Public Class Led
       Set(ByVal v As Integer)
          ' CByte throws OverflowException for values outside 0 to 255.
          brightValue = CByte(v)
-         Dim cs As Color()
-         cs = New Color() {Color.FromArgb(CInt(brightValue), color1Value.R, color1Value.G, color1Value.B)}
-         ' Only the existing brush is edited here. This relies on the constructor having run
-         ' recalc_value, and a later recalc rebuilds the brush from the same fields.
-         ledBrush.SurroundColors = cs
+         ' The brush is rebuilt from the fields, not edited: Mono's libgdiplus ignores
+         ' SurroundColors set on a brush that has already painted.
+         recalc_value()
          Refresh()
       End Set
    End Property
@@ -131,10 +129,8 @@ Public Class Led
       End Get
       Set(ByVal v As Color)
          color1Value = v
-         Dim cs As Color()
-            cs = New Color() {Color.FromArgb(CInt(brightValue), color1Value.R, color1Value.G, color1Value.B)}
-            ledBrush.SurroundColors = cs
-            Refresh()
+         recalc_value()
+         Refresh()
       End Set
    End Property
    Public Property Color2() As Color

@@ -1486,6 +1486,22 @@ Public Class Slider
                 TimerLight.Enabled = False
             End If
         End If
+
+        ' A slow click on the track glides the knob to y_click_fon_current, step_y_fon pixels a
+        ' tick, and sets Value from its position as a drag does. The timer runs on while either
+        ' the glide or the fade is unfinished.
+        If step_y_fon > 0 Then
+            Dim nY As Integer = Regulator.Location.Y
+            If Math.Abs(y_click_fon_current - nY) <= step_y_fon Then
+                nY = y_click_fon_current
+                step_y_fon = 0
+            Else
+                nY = nY + Math.Sign(y_click_fon_current - nY) * step_y_fon
+            End If
+            Regulator.Location = New Point(Regulator.Location.X, nY)
+            edit_Value(nY)
+            TimerLight.Enabled = step_y_fon > 0 Or MiSliderTypeClick <> String.Empty
+        End If
     End Sub
 
 #End Region

@@ -155,15 +155,15 @@ Partial Class frmLight
         '
         'sldTimerRunLight
         '
-        Me.sldTimerRunLight.ActionClick = InstrumentationLib.Slider.TypActionClick.Step
-        Me.sldTimerRunLight.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Value
+        Me.sldTimerRunLight.ActionClick = InstrumentationLib.Slider.TypActionClick.AddStep
+        Me.sldTimerRunLight.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Fast
         Me.sldTimerRunLight.Bright = 255
         Me.sldTimerRunLight.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sldTimerRunLight.CountStepLight = 10
         Me.sldTimerRunLight.GammaCorrection = True
         Me.sldTimerRunLight.GradientColor1 = System.Drawing.Color.Black
         Me.sldTimerRunLight.GradientColor2 = System.Drawing.Color.WhiteSmoke
-        Me.sldTimerRunLight.GradientStyle = InstrumentationLib.Slider.myGradientStyle.Mix1
+        Me.sldTimerRunLight.GradientStyle = InstrumentationLib.Slider.myGradientStyle.Center
         Me.sldTimerRunLight.IntervalLight = 10
         Me.sldTimerRunLight.IsFocusAfterMove = True
         Me.sldTimerRunLight.Light = True
@@ -187,10 +187,10 @@ Partial Class frmLight
         Me.sldTimerRunLight.RegBorderColor = System.Drawing.Color.Gray
         Me.sldTimerRunLight.RegGradientColor1 = System.Drawing.Color.Black
         Me.sldTimerRunLight.RegGradientColor2 = System.Drawing.Color.WhiteSmoke
-        Me.sldTimerRunLight.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Mix1
+        Me.sldTimerRunLight.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Center
         Me.sldTimerRunLight.RegHeight = 18
         Me.sldTimerRunLight.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sldTimerRunLight.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Pattern2
+        Me.sldTimerRunLight.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Three
         Me.sldTimerRunLight.RegWidth = 12
         Me.sldTimerRunLight.RegWidthBorder = 1
         Me.sldTimerRunLight.Size = New System.Drawing.Size(18, 104)
@@ -330,15 +330,15 @@ Partial Class frmLight
         '
         'sld1RunLight
         '
-        Me.sld1RunLight.ActionClick = InstrumentationLib.Slider.TypActionClick.Step
-        Me.sld1RunLight.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Value
+        Me.sld1RunLight.ActionClick = InstrumentationLib.Slider.TypActionClick.AddStep
+        Me.sld1RunLight.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Fast
         Me.sld1RunLight.Bright = 255
         Me.sld1RunLight.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sld1RunLight.CountStepLight = 10
         Me.sld1RunLight.GammaCorrection = True
         Me.sld1RunLight.GradientColor1 = System.Drawing.Color.Black
         Me.sld1RunLight.GradientColor2 = System.Drawing.Color.WhiteSmoke
-        Me.sld1RunLight.GradientStyle = InstrumentationLib.Slider.myGradientStyle.Mix1
+        Me.sld1RunLight.GradientStyle = InstrumentationLib.Slider.myGradientStyle.Center
         Me.sld1RunLight.IntervalLight = 10
         Me.sld1RunLight.IsFocusAfterMove = True
         Me.sld1RunLight.Light = True
@@ -362,10 +362,10 @@ Partial Class frmLight
         Me.sld1RunLight.RegBorderColor = System.Drawing.Color.Gray
         Me.sld1RunLight.RegGradientColor1 = System.Drawing.Color.Black
         Me.sld1RunLight.RegGradientColor2 = System.Drawing.Color.WhiteSmoke
-        Me.sld1RunLight.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Mix1
+        Me.sld1RunLight.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Center
         Me.sld1RunLight.RegHeight = 18
         Me.sld1RunLight.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sld1RunLight.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Pattern2
+        Me.sld1RunLight.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Three
         Me.sld1RunLight.RegWidth = 12
         Me.sld1RunLight.RegWidthBorder = 1
         Me.sld1RunLight.Size = New System.Drawing.Size(18, 104)
@@ -382,15 +382,15 @@ Partial Class frmLight
         '
         'sld2RunLight
         '
-        Me.sld2RunLight.ActionClick = InstrumentationLib.Slider.TypActionClick.Step
-        Me.sld2RunLight.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Value
+        Me.sld2RunLight.ActionClick = InstrumentationLib.Slider.TypActionClick.AddStep
+        Me.sld2RunLight.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Fast
         Me.sld2RunLight.Bright = 255
         Me.sld2RunLight.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sld2RunLight.CountStepLight = 10
         Me.sld2RunLight.GammaCorrection = True
         Me.sld2RunLight.GradientColor1 = System.Drawing.Color.Black
         Me.sld2RunLight.GradientColor2 = System.Drawing.Color.WhiteSmoke
-        Me.sld2RunLight.GradientStyle = InstrumentationLib.Slider.myGradientStyle.Mix1
+        Me.sld2RunLight.GradientStyle = InstrumentationLib.Slider.myGradientStyle.Center
         Me.sld2RunLight.IntervalLight = 10
         Me.sld2RunLight.IsFocusAfterMove = True
         Me.sld2RunLight.Light = True
@@ -414,10 +414,10 @@ Partial Class frmLight
         Me.sld2RunLight.RegBorderColor = System.Drawing.Color.Gray
         Me.sld2RunLight.RegGradientColor1 = System.Drawing.Color.Black
         Me.sld2RunLight.RegGradientColor2 = System.Drawing.Color.WhiteSmoke
-        Me.sld2RunLight.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Mix1
+        Me.sld2RunLight.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Center
         Me.sld2RunLight.RegHeight = 18
         Me.sld2RunLight.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sld2RunLight.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Pattern2
+        Me.sld2RunLight.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Three
         Me.sld2RunLight.RegWidth = 12
         Me.sld2RunLight.RegWidthBorder = 1
         Me.sld2RunLight.Size = New System.Drawing.Size(18, 104)
@@ -434,15 +434,15 @@ Partial Class frmLight
         '
         'sld3RunLight
         '
-        Me.sld3RunLight.ActionClick = InstrumentationLib.Slider.TypActionClick.Step
-        Me.sld3RunLight.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Value
+        Me.sld3RunLight.ActionClick = InstrumentationLib.Slider.TypActionClick.AddStep
+        Me.sld3RunLight.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Fast
         Me.sld3RunLight.Bright = 255
         Me.sld3RunLight.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sld3RunLight.CountStepLight = 10
         Me.sld3RunLight.GammaCorrection = True
         Me.sld3RunLight.GradientColor1 = System.Drawing.Color.Black
         Me.sld3RunLight.GradientColor2 = System.Drawing.Color.WhiteSmoke
-        Me.sld3RunLight.GradientStyle = InstrumentationLib.Slider.myGradientStyle.Mix1
+        Me.sld3RunLight.GradientStyle = InstrumentationLib.Slider.myGradientStyle.Center
         Me.sld3RunLight.IntervalLight = 10
         Me.sld3RunLight.IsFocusAfterMove = True
         Me.sld3RunLight.Light = True
@@ -466,10 +466,10 @@ Partial Class frmLight
         Me.sld3RunLight.RegBorderColor = System.Drawing.Color.Gray
         Me.sld3RunLight.RegGradientColor1 = System.Drawing.Color.Black
         Me.sld3RunLight.RegGradientColor2 = System.Drawing.Color.WhiteSmoke
-        Me.sld3RunLight.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Mix1
+        Me.sld3RunLight.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Center
         Me.sld3RunLight.RegHeight = 18
         Me.sld3RunLight.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sld3RunLight.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Pattern2
+        Me.sld3RunLight.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Three
         Me.sld3RunLight.RegWidth = 12
         Me.sld3RunLight.RegWidthBorder = 1
         Me.sld3RunLight.Size = New System.Drawing.Size(18, 104)
@@ -496,15 +496,15 @@ Partial Class frmLight
         '
         'sld4RunLight
         '
-        Me.sld4RunLight.ActionClick = InstrumentationLib.Slider.TypActionClick.Step
-        Me.sld4RunLight.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Value
+        Me.sld4RunLight.ActionClick = InstrumentationLib.Slider.TypActionClick.AddStep
+        Me.sld4RunLight.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Fast
         Me.sld4RunLight.Bright = 255
         Me.sld4RunLight.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sld4RunLight.CountStepLight = 10
         Me.sld4RunLight.GammaCorrection = True
         Me.sld4RunLight.GradientColor1 = System.Drawing.Color.Black
         Me.sld4RunLight.GradientColor2 = System.Drawing.Color.WhiteSmoke
-        Me.sld4RunLight.GradientStyle = InstrumentationLib.Slider.myGradientStyle.Mix1
+        Me.sld4RunLight.GradientStyle = InstrumentationLib.Slider.myGradientStyle.Center
         Me.sld4RunLight.IntervalLight = 10
         Me.sld4RunLight.IsFocusAfterMove = True
         Me.sld4RunLight.Light = True
@@ -528,10 +528,10 @@ Partial Class frmLight
         Me.sld4RunLight.RegBorderColor = System.Drawing.Color.Gray
         Me.sld4RunLight.RegGradientColor1 = System.Drawing.Color.Black
         Me.sld4RunLight.RegGradientColor2 = System.Drawing.Color.WhiteSmoke
-        Me.sld4RunLight.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Mix1
+        Me.sld4RunLight.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Center
         Me.sld4RunLight.RegHeight = 18
         Me.sld4RunLight.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sld4RunLight.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Pattern2
+        Me.sld4RunLight.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Three
         Me.sld4RunLight.RegWidth = 12
         Me.sld4RunLight.RegWidthBorder = 1
         Me.sld4RunLight.Size = New System.Drawing.Size(18, 104)
@@ -558,15 +558,15 @@ Partial Class frmLight
         '
         'sld5RunLight
         '
-        Me.sld5RunLight.ActionClick = InstrumentationLib.Slider.TypActionClick.Step
-        Me.sld5RunLight.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Value
+        Me.sld5RunLight.ActionClick = InstrumentationLib.Slider.TypActionClick.AddStep
+        Me.sld5RunLight.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Fast
         Me.sld5RunLight.Bright = 255
         Me.sld5RunLight.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sld5RunLight.CountStepLight = 10
         Me.sld5RunLight.GammaCorrection = True
         Me.sld5RunLight.GradientColor1 = System.Drawing.Color.Black
         Me.sld5RunLight.GradientColor2 = System.Drawing.Color.WhiteSmoke
-        Me.sld5RunLight.GradientStyle = InstrumentationLib.Slider.myGradientStyle.Mix1
+        Me.sld5RunLight.GradientStyle = InstrumentationLib.Slider.myGradientStyle.Center
         Me.sld5RunLight.IntervalLight = 10
         Me.sld5RunLight.IsFocusAfterMove = True
         Me.sld5RunLight.Light = True
@@ -590,10 +590,10 @@ Partial Class frmLight
         Me.sld5RunLight.RegBorderColor = System.Drawing.Color.Gray
         Me.sld5RunLight.RegGradientColor1 = System.Drawing.Color.Black
         Me.sld5RunLight.RegGradientColor2 = System.Drawing.Color.WhiteSmoke
-        Me.sld5RunLight.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Mix1
+        Me.sld5RunLight.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Center
         Me.sld5RunLight.RegHeight = 18
         Me.sld5RunLight.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sld5RunLight.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Pattern2
+        Me.sld5RunLight.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Three
         Me.sld5RunLight.RegWidth = 12
         Me.sld5RunLight.RegWidthBorder = 1
         Me.sld5RunLight.Size = New System.Drawing.Size(18, 104)
@@ -620,15 +620,15 @@ Partial Class frmLight
         '
         'sld6RunLight
         '
-        Me.sld6RunLight.ActionClick = InstrumentationLib.Slider.TypActionClick.Step
-        Me.sld6RunLight.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Value
+        Me.sld6RunLight.ActionClick = InstrumentationLib.Slider.TypActionClick.AddStep
+        Me.sld6RunLight.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Fast
         Me.sld6RunLight.Bright = 255
         Me.sld6RunLight.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sld6RunLight.CountStepLight = 10
         Me.sld6RunLight.GammaCorrection = True
         Me.sld6RunLight.GradientColor1 = System.Drawing.Color.Black
         Me.sld6RunLight.GradientColor2 = System.Drawing.Color.WhiteSmoke
-        Me.sld6RunLight.GradientStyle = InstrumentationLib.Slider.myGradientStyle.Mix1
+        Me.sld6RunLight.GradientStyle = InstrumentationLib.Slider.myGradientStyle.Center
         Me.sld6RunLight.IntervalLight = 10
         Me.sld6RunLight.IsFocusAfterMove = True
         Me.sld6RunLight.Light = True
@@ -652,10 +652,10 @@ Partial Class frmLight
         Me.sld6RunLight.RegBorderColor = System.Drawing.Color.Gray
         Me.sld6RunLight.RegGradientColor1 = System.Drawing.Color.Black
         Me.sld6RunLight.RegGradientColor2 = System.Drawing.Color.WhiteSmoke
-        Me.sld6RunLight.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Mix1
+        Me.sld6RunLight.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Center
         Me.sld6RunLight.RegHeight = 18
         Me.sld6RunLight.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sld6RunLight.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Pattern2
+        Me.sld6RunLight.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Three
         Me.sld6RunLight.RegWidth = 12
         Me.sld6RunLight.RegWidthBorder = 1
         Me.sld6RunLight.Size = New System.Drawing.Size(18, 104)
@@ -682,15 +682,15 @@ Partial Class frmLight
         '
         'sld7RunLight
         '
-        Me.sld7RunLight.ActionClick = InstrumentationLib.Slider.TypActionClick.Step
-        Me.sld7RunLight.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Value
+        Me.sld7RunLight.ActionClick = InstrumentationLib.Slider.TypActionClick.AddStep
+        Me.sld7RunLight.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Fast
         Me.sld7RunLight.Bright = 255
         Me.sld7RunLight.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sld7RunLight.CountStepLight = 10
         Me.sld7RunLight.GammaCorrection = True
         Me.sld7RunLight.GradientColor1 = System.Drawing.Color.Black
         Me.sld7RunLight.GradientColor2 = System.Drawing.Color.WhiteSmoke
-        Me.sld7RunLight.GradientStyle = InstrumentationLib.Slider.myGradientStyle.Mix1
+        Me.sld7RunLight.GradientStyle = InstrumentationLib.Slider.myGradientStyle.Center
         Me.sld7RunLight.IntervalLight = 10
         Me.sld7RunLight.IsFocusAfterMove = True
         Me.sld7RunLight.Light = True
@@ -714,10 +714,10 @@ Partial Class frmLight
         Me.sld7RunLight.RegBorderColor = System.Drawing.Color.Gray
         Me.sld7RunLight.RegGradientColor1 = System.Drawing.Color.Black
         Me.sld7RunLight.RegGradientColor2 = System.Drawing.Color.WhiteSmoke
-        Me.sld7RunLight.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Mix1
+        Me.sld7RunLight.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Center
         Me.sld7RunLight.RegHeight = 18
         Me.sld7RunLight.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sld7RunLight.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Pattern2
+        Me.sld7RunLight.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Three
         Me.sld7RunLight.RegWidth = 12
         Me.sld7RunLight.RegWidthBorder = 1
         Me.sld7RunLight.Size = New System.Drawing.Size(18, 104)
@@ -744,15 +744,15 @@ Partial Class frmLight
         '
         'sld8RunLight
         '
-        Me.sld8RunLight.ActionClick = InstrumentationLib.Slider.TypActionClick.Step
-        Me.sld8RunLight.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Value
+        Me.sld8RunLight.ActionClick = InstrumentationLib.Slider.TypActionClick.AddStep
+        Me.sld8RunLight.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Fast
         Me.sld8RunLight.Bright = 255
         Me.sld8RunLight.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sld8RunLight.CountStepLight = 10
         Me.sld8RunLight.GammaCorrection = True
         Me.sld8RunLight.GradientColor1 = System.Drawing.Color.Black
         Me.sld8RunLight.GradientColor2 = System.Drawing.Color.WhiteSmoke
-        Me.sld8RunLight.GradientStyle = InstrumentationLib.Slider.myGradientStyle.Mix1
+        Me.sld8RunLight.GradientStyle = InstrumentationLib.Slider.myGradientStyle.Center
         Me.sld8RunLight.IntervalLight = 10
         Me.sld8RunLight.IsFocusAfterMove = True
         Me.sld8RunLight.Light = True
@@ -776,10 +776,10 @@ Partial Class frmLight
         Me.sld8RunLight.RegBorderColor = System.Drawing.Color.Gray
         Me.sld8RunLight.RegGradientColor1 = System.Drawing.Color.Black
         Me.sld8RunLight.RegGradientColor2 = System.Drawing.Color.WhiteSmoke
-        Me.sld8RunLight.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Mix1
+        Me.sld8RunLight.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Center
         Me.sld8RunLight.RegHeight = 18
         Me.sld8RunLight.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sld8RunLight.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Pattern2
+        Me.sld8RunLight.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Three
         Me.sld8RunLight.RegWidth = 12
         Me.sld8RunLight.RegWidthBorder = 1
         Me.sld8RunLight.Size = New System.Drawing.Size(18, 104)

@@ -339,8 +339,8 @@ Partial Class frmLight
         '
         'sldTimerEeprom
         '
-        Me.sldTimerEeprom.ActionClick = InstrumentationLib.Slider.TypActionClick.All
-        Me.sldTimerEeprom.AutoMoving = InstrumentationLib.Slider.myAutoMoving.NotMove
+        Me.sldTimerEeprom.ActionClick = InstrumentationLib.Slider.TypActionClick.ToPoint
+        Me.sldTimerEeprom.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Fast
         Me.sldTimerEeprom.Bright = 255
         Me.sldTimerEeprom.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sldTimerEeprom.CountStepLight = 10
@@ -374,7 +374,7 @@ Partial Class frmLight
         Me.sldTimerEeprom.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.vertical
         Me.sldTimerEeprom.RegHeight = 18
         Me.sldTimerEeprom.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sldTimerEeprom.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.FarSimple
+        Me.sldTimerEeprom.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Three
         Me.sldTimerEeprom.RegWidth = 12
         Me.sldTimerEeprom.RegWidthBorder = 1
         Me.sldTimerEeprom.Size = New System.Drawing.Size(18, 104)
@@ -514,8 +514,8 @@ Partial Class frmLight
         '
         'sld1Eeprom
         '
-        Me.sld1Eeprom.ActionClick = InstrumentationLib.Slider.TypActionClick.All
-        Me.sld1Eeprom.AutoMoving = InstrumentationLib.Slider.myAutoMoving.NotMove
+        Me.sld1Eeprom.ActionClick = InstrumentationLib.Slider.TypActionClick.ToPoint
+        Me.sld1Eeprom.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Fast
         Me.sld1Eeprom.Bright = 255
         Me.sld1Eeprom.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sld1Eeprom.CountStepLight = 10
@@ -549,7 +549,7 @@ Partial Class frmLight
         Me.sld1Eeprom.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.vertical
         Me.sld1Eeprom.RegHeight = 18
         Me.sld1Eeprom.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sld1Eeprom.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.FarSimple
+        Me.sld1Eeprom.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Three
         Me.sld1Eeprom.RegWidth = 12
         Me.sld1Eeprom.RegWidthBorder = 1
         Me.sld1Eeprom.Size = New System.Drawing.Size(18, 104)
@@ -566,8 +566,8 @@ Partial Class frmLight
         '
         'sld2Eeprom
         '
-        Me.sld2Eeprom.ActionClick = InstrumentationLib.Slider.TypActionClick.All
-        Me.sld2Eeprom.AutoMoving = InstrumentationLib.Slider.myAutoMoving.NotMove
+        Me.sld2Eeprom.ActionClick = InstrumentationLib.Slider.TypActionClick.ToPoint
+        Me.sld2Eeprom.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Fast
         Me.sld2Eeprom.Bright = 255
         Me.sld2Eeprom.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sld2Eeprom.CountStepLight = 10
@@ -601,7 +601,7 @@ Partial Class frmLight
         Me.sld2Eeprom.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.vertical
         Me.sld2Eeprom.RegHeight = 18
         Me.sld2Eeprom.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sld2Eeprom.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.FarSimple
+        Me.sld2Eeprom.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Three
         Me.sld2Eeprom.RegWidth = 12
         Me.sld2Eeprom.RegWidthBorder = 1
         Me.sld2Eeprom.Size = New System.Drawing.Size(18, 104)
@@ -618,8 +618,8 @@ Partial Class frmLight
         '
         'sld3Eeprom
         '
-        Me.sld3Eeprom.ActionClick = InstrumentationLib.Slider.TypActionClick.All
-        Me.sld3Eeprom.AutoMoving = InstrumentationLib.Slider.myAutoMoving.NotMove
+        Me.sld3Eeprom.ActionClick = InstrumentationLib.Slider.TypActionClick.ToPoint
+        Me.sld3Eeprom.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Fast
         Me.sld3Eeprom.Bright = 255
         Me.sld3Eeprom.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sld3Eeprom.CountStepLight = 10
@@ -653,7 +653,7 @@ Partial Class frmLight
         Me.sld3Eeprom.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.vertical
         Me.sld3Eeprom.RegHeight = 18
         Me.sld3Eeprom.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sld3Eeprom.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.FarSimple
+        Me.sld3Eeprom.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Three
         Me.sld3Eeprom.RegWidth = 12
         Me.sld3Eeprom.RegWidthBorder = 1
         Me.sld3Eeprom.Size = New System.Drawing.Size(18, 104)
@@ -680,8 +680,8 @@ Partial Class frmLight
         '
         'sld4Eeprom
         '
-        Me.sld4Eeprom.ActionClick = InstrumentationLib.Slider.TypActionClick.All
-        Me.sld4Eeprom.AutoMoving = InstrumentationLib.Slider.myAutoMoving.NotMove
+        Me.sld4Eeprom.ActionClick = InstrumentationLib.Slider.TypActionClick.ToPoint
+        Me.sld4Eeprom.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Fast
         Me.sld4Eeprom.Bright = 255
         Me.sld4Eeprom.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sld4Eeprom.CountStepLight = 10
@@ -715,7 +715,7 @@ Partial Class frmLight
         Me.sld4Eeprom.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.vertical
         Me.sld4Eeprom.RegHeight = 18
         Me.sld4Eeprom.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sld4Eeprom.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.FarSimple
+        Me.sld4Eeprom.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Three
         Me.sld4Eeprom.RegWidth = 12
         Me.sld4Eeprom.RegWidthBorder = 1
         Me.sld4Eeprom.Size = New System.Drawing.Size(18, 104)
@@ -742,8 +742,8 @@ Partial Class frmLight
         '
         'sld5Eeprom
         '
-        Me.sld5Eeprom.ActionClick = InstrumentationLib.Slider.TypActionClick.All
-        Me.sld5Eeprom.AutoMoving = InstrumentationLib.Slider.myAutoMoving.NotMove
+        Me.sld5Eeprom.ActionClick = InstrumentationLib.Slider.TypActionClick.ToPoint
+        Me.sld5Eeprom.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Fast
         Me.sld5Eeprom.Bright = 255
         Me.sld5Eeprom.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sld5Eeprom.CountStepLight = 10
@@ -777,7 +777,7 @@ Partial Class frmLight
         Me.sld5Eeprom.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.vertical
         Me.sld5Eeprom.RegHeight = 18
         Me.sld5Eeprom.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sld5Eeprom.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.FarSimple
+        Me.sld5Eeprom.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Three
         Me.sld5Eeprom.RegWidth = 12
         Me.sld5Eeprom.RegWidthBorder = 1
         Me.sld5Eeprom.Size = New System.Drawing.Size(18, 104)
@@ -804,8 +804,8 @@ Partial Class frmLight
         '
         'sld6Eeprom
         '
-        Me.sld6Eeprom.ActionClick = InstrumentationLib.Slider.TypActionClick.All
-        Me.sld6Eeprom.AutoMoving = InstrumentationLib.Slider.myAutoMoving.NotMove
+        Me.sld6Eeprom.ActionClick = InstrumentationLib.Slider.TypActionClick.ToPoint
+        Me.sld6Eeprom.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Fast
         Me.sld6Eeprom.Bright = 255
         Me.sld6Eeprom.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sld6Eeprom.CountStepLight = 10

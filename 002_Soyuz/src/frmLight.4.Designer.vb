@@ -37,7 +37,7 @@ Partial Class frmLight
         Me.sld6Eeprom.RegGradientStyle = Slider.myGradientStyle.Vertical
         Me.sld6Eeprom.RegHeight = 18
         Me.sld6Eeprom.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sld6Eeprom.RegMediumLineStyle = Slider.myRegMediumLineStyle.SolidLine
+        Me.sld6Eeprom.RegMediumLineStyle = Slider.myRegMediumLineStyle.One
         Me.sld6Eeprom.RegWidth = 12
         Me.sld6Eeprom.RegWidthBorder = 1
         Me.sld6Eeprom.Size = New System.Drawing.Size(18, 104)
@@ -64,8 +64,8 @@ Partial Class frmLight
         '
         'sld7Eeprom
         '
-        Me.sld7Eeprom.ActionClick = Slider.TypActionClick.MovingSlowFast
-        Me.sld7Eeprom.AutoMoving = Slider.myAutoMoving.Increasing
+        Me.sld7Eeprom.ActionClick = Slider.TypActionClick.ToPoint
+        Me.sld7Eeprom.AutoMoving = Slider.myAutoMoving.Slow
         Me.sld7Eeprom.Bright = CType(255,Byte)
         Me.sld7Eeprom.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sld7Eeprom.CountStepLight = 10
@@ -99,7 +99,7 @@ Partial Class frmLight
         Me.sld7Eeprom.RegGradientStyle = Slider.myGradientStyle.Vertical
         Me.sld7Eeprom.RegHeight = 18
         Me.sld7Eeprom.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sld7Eeprom.RegMediumLineStyle = Slider.myRegMediumLineStyle.SolidLine
+        Me.sld7Eeprom.RegMediumLineStyle = Slider.myRegMediumLineStyle.One
         Me.sld7Eeprom.RegWidth = 12
         Me.sld7Eeprom.RegWidthBorder = 1
         Me.sld7Eeprom.Size = New System.Drawing.Size(18, 104)
@@ -126,8 +126,8 @@ Partial Class frmLight
         '
         'sld8Eeprom
         '
-        Me.sld8Eeprom.ActionClick = Slider.TypActionClick.MovingSlowFast
-        Me.sld8Eeprom.AutoMoving = Slider.myAutoMoving.Increasing
+        Me.sld8Eeprom.ActionClick = Slider.TypActionClick.ToPoint
+        Me.sld8Eeprom.AutoMoving = Slider.myAutoMoving.Slow
         Me.sld8Eeprom.Bright = CType(255,Byte)
         Me.sld8Eeprom.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sld8Eeprom.CountStepLight = 10
@@ -161,7 +161,7 @@ Partial Class frmLight
         Me.sld8Eeprom.RegGradientStyle = Slider.myGradientStyle.Vertical
         Me.sld8Eeprom.RegHeight = 18
         Me.sld8Eeprom.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sld8Eeprom.RegMediumLineStyle = Slider.myRegMediumLineStyle.SolidLine
+        Me.sld8Eeprom.RegMediumLineStyle = Slider.myRegMediumLineStyle.One
         Me.sld8Eeprom.RegWidth = 12
         Me.sld8Eeprom.RegWidthBorder = 1
         Me.sld8Eeprom.Size = New System.Drawing.Size(18, 104)

@@ -233,7 +233,7 @@ Partial Class frmLight
         '
         'Led8
         '
-        Me.Led8.AlignGradient = InstrumentationLib.Led.myAlignGradient.Horizontal
+        Me.Led8.AlignGradient = InstrumentationLib.Led.myAlignGradient.Center
         Me.Led8.Border1Color1 = System.Drawing.Color.Gray
         Me.Led8.Border1Color2 = System.Drawing.Color.Black
         Me.Led8.Border2Color1 = System.Drawing.Color.Black
@@ -258,7 +258,7 @@ Partial Class frmLight
         '
         'Led7
         '
-        Me.Led7.AlignGradient = InstrumentationLib.Led.myAlignGradient.Horizontal
+        Me.Led7.AlignGradient = InstrumentationLib.Led.myAlignGradient.Center
         Me.Led7.Border1Color1 = System.Drawing.Color.Gray
         Me.Led7.Border1Color2 = System.Drawing.Color.Black
         Me.Led7.Border2Color1 = System.Drawing.Color.Black
@@ -283,7 +283,7 @@ Partial Class frmLight
         '
         'Led6
         '
-        Me.Led6.AlignGradient = InstrumentationLib.Led.myAlignGradient.Horizontal
+        Me.Led6.AlignGradient = InstrumentationLib.Led.myAlignGradient.Center
         Me.Led6.Border1Color1 = System.Drawing.Color.Gray
         Me.Led6.Border1Color2 = System.Drawing.Color.Black
         Me.Led6.Border2Color1 = System.Drawing.Color.Black
@@ -308,7 +308,7 @@ Partial Class frmLight
         '
         'Led5
         '
-        Me.Led5.AlignGradient = InstrumentationLib.Led.myAlignGradient.Horizontal
+        Me.Led5.AlignGradient = InstrumentationLib.Led.myAlignGradient.Center
         Me.Led5.Border1Color1 = System.Drawing.Color.Gray
         Me.Led5.Border1Color2 = System.Drawing.Color.Black
         Me.Led5.Border2Color1 = System.Drawing.Color.Black
@@ -333,7 +333,7 @@ Partial Class frmLight
         '
         'Led4
         '
-        Me.Led4.AlignGradient = InstrumentationLib.Led.myAlignGradient.Horizontal
+        Me.Led4.AlignGradient = InstrumentationLib.Led.myAlignGradient.Center
         Me.Led4.Border1Color1 = System.Drawing.Color.Gray
         Me.Led4.Border1Color2 = System.Drawing.Color.Black
         Me.Led4.Border2Color1 = System.Drawing.Color.Black
@@ -358,7 +358,7 @@ Partial Class frmLight
         '
         'Led3
         '
-        Me.Led3.AlignGradient = InstrumentationLib.Led.myAlignGradient.Horizontal
+        Me.Led3.AlignGradient = InstrumentationLib.Led.myAlignGradient.Center
         Me.Led3.Border1Color1 = System.Drawing.Color.Gray
         Me.Led3.Border1Color2 = System.Drawing.Color.Black
         Me.Led3.Border2Color1 = System.Drawing.Color.Black
@@ -383,7 +383,7 @@ Partial Class frmLight
         '
         'Led2
         '
-        Me.Led2.AlignGradient = InstrumentationLib.Led.myAlignGradient.Horizontal
+        Me.Led2.AlignGradient = InstrumentationLib.Led.myAlignGradient.Center
         Me.Led2.Border1Color1 = System.Drawing.Color.Gray
         Me.Led2.Border1Color2 = System.Drawing.Color.Black
         Me.Led2.Border2Color1 = System.Drawing.Color.Black
@@ -408,7 +408,7 @@ Partial Class frmLight
         '
         'Led1
         '
-        Me.Led1.AlignGradient = InstrumentationLib.Led.myAlignGradient.Horizontal
+        Me.Led1.AlignGradient = InstrumentationLib.Led.myAlignGradient.Center
         Me.Led1.Border1Color1 = System.Drawing.Color.Gray
         Me.Led1.Border1Color2 = System.Drawing.Color.Black
         Me.Led1.Border2Color1 = System.Drawing.Color.Black

@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmLight
     Inherits System.Windows.Forms.Form
+
+    'Форма переопределяет dispose для очистки списка компонентов.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Является обязательной для конструктора форм Windows Forms
+    Private components As System.ComponentModel.IContainer
 
     'Примечание: следующая процедура является обязательной для конструктора форм Windows Forms
     'Для ее изменения используйте конструктор форм Windows Form.  
@@ -383,15 +399,15 @@ Partial Class frmLight
         '
         'sldSelectiv
         '
-        Me.sldSelectiv.ActionClick = InstrumentationLib.Slider.TypActionClick.Moving
-        Me.sldSelectiv.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Moving
+        Me.sldSelectiv.ActionClick = InstrumentationLib.Slider.TypActionClick.ToPoint
+        Me.sldSelectiv.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Slow
         Me.sldSelectiv.Bright = CType(255, Byte)
         Me.sldSelectiv.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sldSelectiv.CountStepLight = CType(10, Byte)
         Me.sldSelectiv.GammaCorrection = True
         Me.sldSelectiv.GradientColor1 = System.Drawing.Color.Black
         Me.sldSelectiv.GradientColor2 = System.Drawing.Color.WhiteSmoke
-        Me.sldSelectiv.GradientStyle = InstrumentationLib.Slider.myGradientStyle.Vertical_Center_Color1
+        Me.sldSelectiv.GradientStyle = InstrumentationLib.Slider.myGradientStyle.Vertical
         Me.sldSelectiv.IntervalLight = CType(10, Byte)
         Me.sldSelectiv.IsFocusAfterMove = True
         Me.sldSelectiv.Light = True
@@ -415,10 +431,10 @@ Partial Class frmLight
         Me.sldSelectiv.RegBorderColor = System.Drawing.Color.Gray
         Me.sldSelectiv.RegGradientColor1 = System.Drawing.Color.Black
         Me.sldSelectiv.RegGradientColor2 = System.Drawing.Color.WhiteSmoke
-        Me.sldSelectiv.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Vertical_Center_Color1
+        Me.sldSelectiv.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Vertical
         Me.sldSelectiv.RegHeight = CType(18, Byte)
         Me.sldSelectiv.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sldSelectiv.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Line
+        Me.sldSelectiv.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.One
         Me.sldSelectiv.RegWidth = CType(12, Byte)
         Me.sldSelectiv.RegWidthBorder = CType(1, Byte)
         Me.sldSelectiv.Size = New System.Drawing.Size(18, 74)
@@ -435,15 +451,15 @@ Partial Class frmLight
         '
         'sldDecline
         '
-        Me.sldDecline.ActionClick = InstrumentationLib.Slider.TypActionClick.Moving
-        Me.sldDecline.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Moving
+        Me.sldDecline.ActionClick = InstrumentationLib.Slider.TypActionClick.ToPoint
+        Me.sldDecline.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Slow
         Me.sldDecline.Bright = CType(255, Byte)
         Me.sldDecline.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sldDecline.CountStepLight = CType(10, Byte)
         Me.sldDecline.GammaCorrection = True
         Me.sldDecline.GradientColor1 = System.Drawing.Color.Black
         Me.sldDecline.GradientColor2 = System.Drawing.Color.WhiteSmoke
-        Me.sldDecline.GradientStyle = InstrumentationLib.Slider.myGradientStyle.Vertical_Center_Color1
+        Me.sldDecline.GradientStyle = InstrumentationLib.Slider.myGradientStyle.Vertical
         Me.sldDecline.IntervalLight = CType(10, Byte)
         Me.sldDecline.IsFocusAfterMove = True
         Me.sldDecline.Light = True
@@ -467,10 +483,10 @@ Partial Class frmLight
         Me.sldDecline.RegBorderColor = System.Drawing.Color.Gray
         Me.sldDecline.RegGradientColor1 = System.Drawing.Color.Black
         Me.sldDecline.RegGradientColor2 = System.Drawing.Color.WhiteSmoke
-        Me.sldDecline.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Vertical_Center_Color1
+        Me.sldDecline.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Vertical
         Me.sldDecline.RegHeight = CType(18, Byte)
         Me.sldDecline.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sldDecline.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Line
+        Me.sldDecline.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.One
         Me.sldDecline.RegWidth = CType(12, Byte)
         Me.sldDecline.RegWidthBorder = CType(1, Byte)
         Me.sldDecline.Size = New System.Drawing.Size(18, 74)
@@ -593,12 +609,12 @@ Partial Class frmLight
         Me.gaugMaster.BkGdGrCol1 = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.gaugMaster.BkGdGrCol2 = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.gaugMaster.BkGdHeight = 137
-        Me.gaugMaster.BkGdStyle = InstrumentationLib.Gauge.myBkGdStyle.Back_GradientRadial
+        Me.gaugMaster.BkGdStyle = InstrumentationLib.Gauge.myBkGdStyle.Style1
         Me.gaugMaster.BkGdWidth = 137
         Me.gaugMaster.Bright = CType(255, Byte)
-        Me.gaugMaster.CapGradientStyle = InstrumentationLib.Gauge.myInnerGradientStyle.Three_Color1_Border
+        Me.gaugMaster.CapGradientStyle = InstrumentationLib.Gauge.myInnerGradientStyle.Center
         Me.gaugMaster.CapRadius = 32
-        Me.gaugMaster.CapReflection = InstrumentationLib.Gauge.myCapReflection.No
+        Me.gaugMaster.CapReflection = InstrumentationLib.Gauge.myCapReflection.Circle
         Me.gaugMaster.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.gaugMaster.CountStepLight = CType(10, Byte)
         Me.gaugMaster.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
@@ -611,10 +627,10 @@ Partial Class frmLight
         Me.gaugMaster.IntervalLight = CType(5, Byte)
         Me.gaugMaster.KnobDrawColor = System.Drawing.Color.Black
         Me.gaugMaster.KnobDrawContur = False
-        Me.gaugMaster.KnobGradientStyle = InstrumentationLib.Gauge.myGradientStyle.Vertical_Center_Color2
+        Me.gaugMaster.KnobGradientStyle = InstrumentationLib.Gauge.myGradientStyle.Vertical
         Me.gaugMaster.KnobRadius = 41
-        Me.gaugMaster.KnobStyle = InstrumentationLib.Gauge.myKnobStyle.Dark
-        Me.gaugMaster.KnobVisibleStyle = InstrumentationLib.Gauge.myKnobVisibleStyle.Visible
+        Me.gaugMaster.KnobStyle = InstrumentationLib.Gauge.myKnobStyle.Style1
+        Me.gaugMaster.KnobVisibleStyle = InstrumentationLib.Gauge.myKnobVisibleStyle.All
         Me.gaugMaster.Light = True
         Me.gaugMaster.LightColor1 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
         Me.gaugMaster.LightColor2 = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
@@ -622,13 +638,13 @@ Partial Class frmLight
         Me.gaugMaster.LocationLabel = New System.Drawing.Point(2, 4)
         Me.gaugMaster.MarkerColor1 = System.Drawing.Color.White
         Me.gaugMaster.MarkerColor2 = System.Drawing.Color.Black
-        Me.gaugMaster.MarkerGradientStyle = InstrumentationLib.Gauge.myGradientStyle.Horizontal_Center_Color1
+        Me.gaugMaster.MarkerGradientStyle = InstrumentationLib.Gauge.myGradientStyle.Horizontal
         Me.gaugMaster.MarkerHeight = 9
         Me.gaugMaster.MarkerLight = True
         Me.gaugMaster.MarkerLightColor1 = System.Drawing.Color.White
         Me.gaugMaster.MarkerLightColor2 = System.Drawing.Color.Black
         Me.gaugMaster.MarkerPosition = 35
-        Me.gaugMaster.MarkerStyle = InstrumentationLib.Gauge.myMarkerStyle.Arrow_Out_Border
+        Me.gaugMaster.MarkerStyle = InstrumentationLib.Gauge.myMarkerStyle.Style1
         Me.gaugMaster.MarkerWidth = 9
         Me.gaugMaster.Name = "gaugMaster"
         Me.gaugMaster.Password = "Gag_kon"
@@ -648,7 +664,7 @@ Partial Class frmLight
         Me.gaugMaster.ScaleRadiusText = CType(51, Byte)
         Me.gaugMaster.ScaleReverse = False
         Me.gaugMaster.ScaleSizeFont = 9.0!
-        Me.gaugMaster.ScaleStyle = InstrumentationLib.Gauge.myScaleStyle.Scale_Min_and_Max
+        Me.gaugMaster.ScaleStyle = InstrumentationLib.Gauge.myScaleStyle.Style1
         Me.gaugMaster.Size = New System.Drawing.Size(137, 137)
         Me.gaugMaster.SizeLabel = New System.Drawing.Size(23, 12)
         Me.gaugMaster.SmoothingMode = System.Drawing.Drawing2D.SmoothingMode.AntiAlias
@@ -661,15 +677,15 @@ Partial Class frmLight
         '
         'sldLogExp
         '
-        Me.sldLogExp.ActionClick = InstrumentationLib.Slider.TypActionClick.Moving
-        Me.sldLogExp.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Moving
+        Me.sldLogExp.ActionClick = InstrumentationLib.Slider.TypActionClick.ToPoint
+        Me.sldLogExp.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Slow
         Me.sldLogExp.Bright = CType(255, Byte)
         Me.sldLogExp.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sldLogExp.CountStepLight = CType(10, Byte)
         Me.sldLogExp.GammaCorrection = True
         Me.sldLogExp.GradientColor1 = System.Drawing.Color.Black
         Me.sldLogExp.GradientColor2 = System.Drawing.Color.WhiteSmoke
-        Me.sldLogExp.GradientStyle = InstrumentationLib.Slider.myGradientStyle.Vertical_Center_Color1
+        Me.sldLogExp.GradientStyle = InstrumentationLib.Slider.myGradientStyle.Vertical
         Me.sldLogExp.IntervalLight = CType(10, Byte)
         Me.sldLogExp.IsFocusAfterMove = True
         Me.sldLogExp.Light = True
@@ -693,10 +709,10 @@ Partial Class frmLight
         Me.sldLogExp.RegBorderColor = System.Drawing.Color.Gray
         Me.sldLogExp.RegGradientColor1 = System.Drawing.Color.Black
         Me.sldLogExp.RegGradientColor2 = System.Drawing.Color.WhiteSmoke
-        Me.sldLogExp.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Vertical_Center_Color1
+        Me.sldLogExp.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Vertical
         Me.sldLogExp.RegHeight = CType(18, Byte)
         Me.sldLogExp.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sldLogExp.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Line
+        Me.sldLogExp.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.One
         Me.sldLogExp.RegWidth = CType(12, Byte)
         Me.sldLogExp.RegWidthBorder = CType(1, Byte)
         Me.sldLogExp.Size = New System.Drawing.Size(18, 74)
@@ -713,15 +729,15 @@ Partial Class frmLight
         '
         'sldPause
         '
-        Me.sldPause.ActionClick = InstrumentationLib.Slider.TypActionClick.Moving
-        Me.sldPause.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Moving
+        Me.sldPause.ActionClick = InstrumentationLib.Slider.TypActionClick.ToPoint
+        Me.sldPause.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Slow
         Me.sldPause.Bright = CType(255, Byte)
         Me.sldPause.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sldPause.CountStepLight = CType(10, Byte)
         Me.sldPause.GammaCorrection = True
         Me.sldPause.GradientColor1 = System.Drawing.Color.Black
         Me.sldPause.GradientColor2 = System.Drawing.Color.WhiteSmoke
-        Me.sldPause.GradientStyle = InstrumentationLib.Slider.myGradientStyle.Vertical_Center_Color1
+        Me.sldPause.GradientStyle = InstrumentationLib.Slider.myGradientStyle.Vertical
         Me.sldPause.IntervalLight = CType(10, Byte)
         Me.sldPause.IsFocusAfterMove = True
         Me.sldPause.Light = True
@@ -745,10 +761,10 @@ Partial Class frmLight
         Me.sldPause.RegBorderColor = System.Drawing.Color.Gray
         Me.sldPause.RegGradientColor1 = System.Drawing.Color.Black
         Me.sldPause.RegGradientColor2 = System.Drawing.Color.WhiteSmoke
-        Me.sldPause.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Vertical_Center_Color1
+        Me.sldPause.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Vertical
         Me.sldPause.RegHeight = CType(18, Byte)
         Me.sldPause.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sldPause.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Line
+        Me.sldPause.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.One
         Me.sldPause.RegWidth = CType(12, Byte)
         Me.sldPause.RegWidthBorder = CType(1, Byte)
         Me.sldPause.Size = New System.Drawing.Size(18, 74)
@@ -799,15 +815,15 @@ Partial Class frmLight
         '
         'sld75Hz
         '
-        Me.sld75Hz.ActionClick = InstrumentationLib.Slider.TypActionClick.Moving
-        Me.sld75Hz.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Moving
+        Me.sld75Hz.ActionClick = InstrumentationLib.Slider.TypActionClick.ToPoint
+        Me.sld75Hz.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Slow
         Me.sld75Hz.Bright = CType(255, Byte)
         Me.sld75Hz.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sld75Hz.CountStepLight = CType(10, Byte)
         Me.sld75Hz.GammaCorrection = True
         Me.sld75Hz.GradientColor1 = System.Drawing.Color.Black
         Me.sld75Hz.GradientColor2 = System.Drawing.Color.WhiteSmoke
-        Me.sld75Hz.GradientStyle = InstrumentationLib.Slider.myGradientStyle.Vertical_Center_Color1
+        Me.sld75Hz.GradientStyle = InstrumentationLib.Slider.myGradientStyle.Vertical
         Me.sld75Hz.IntervalLight = CType(10, Byte)
         Me.sld75Hz.IsFocusAfterMove = True
         Me.sld75Hz.Light = True
@@ -831,10 +847,10 @@ Partial Class frmLight
         Me.sld75Hz.RegBorderColor = System.Drawing.Color.Gray
         Me.sld75Hz.RegGradientColor1 = System.Drawing.Color.Black
         Me.sld75Hz.RegGradientColor2 = System.Drawing.Color.WhiteSmoke
-        Me.sld75Hz.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Vertical_Center_Color1
+        Me.sld75Hz.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Vertical
         Me.sld75Hz.RegHeight = CType(18, Byte)
         Me.sld75Hz.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sld75Hz.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Line
+        Me.sld75Hz.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.One
         Me.sld75Hz.RegWidth = CType(12, Byte)
         Me.sld75Hz.RegWidthBorder = CType(1, Byte)
         Me.sld75Hz.Size = New System.Drawing.Size(18, 74)
@@ -875,4 +891,194 @@ Partial Class frmLight
         InitializeComponentPart5()
         InitializeComponentPart6()
     End Sub
+    Friend WithEvents tabRejim As Dotnetrix.Controls.TabControlEX
+    Friend WithEvents TabPageEX1 As Dotnetrix.Controls.TabPageEX
+    Friend WithEvents grbDinamicZMU As System.Windows.Forms.GroupBox
+    Friend WithEvents lblPik As System.Windows.Forms.Label
+    Friend WithEvents chbPik As InstrumentationLib._CheckBox
+    Friend WithEvents lblAttenuation As System.Windows.Forms.Label
+    Friend WithEvents lblSelectiv As System.Windows.Forms.Label
+    Friend WithEvents sldSelectiv As InstrumentationLib.Slider
+    Friend WithEvents sldDecline As InstrumentationLib.Slider
+    Friend WithEvents grbMaster As System.Windows.Forms.GroupBox
+    Friend WithEvents lblBOtoPause As System.Windows.Forms.Label
+    Friend WithEvents chbBOtoPause As InstrumentationLib._CheckBox
+    Friend WithEvents lblBright As System.Windows.Forms.Label
+    Friend WithEvents lblPause As System.Windows.Forms.Label
+    Friend WithEvents lblLogExp As System.Windows.Forms.Label
+    Friend WithEvents gaugMaster As InstrumentationLib.Gauge
+    Friend WithEvents sldLogExp As InstrumentationLib.Slider
+    Friend WithEvents sldPause As InstrumentationLib.Slider
+    Friend WithEvents grbBrightZMU As System.Windows.Forms.GroupBox
+    Friend WithEvents sld75Hz As InstrumentationLib.Slider
+    Friend WithEvents NameEffect As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents RepeatEffect As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents btnLoadPatternRunLight As System.Windows.Forms.Button
+    Friend WithEvents btnNewPatternRunLight As System.Windows.Forms.Button
+    Friend WithEvents btnSavePatternRunLight As System.Windows.Forms.Button
+    Friend WithEvents btnMinusStepRunLight As System.Windows.Forms.Button
+    Friend WithEvents btnPlusStepRunLight As System.Windows.Forms.Button
+    Friend WithEvents sldTimerRunLight As InstrumentationLib.Slider
+    Friend WithEvents btnPrevStepRunLight As System.Windows.Forms.Button
+    Friend WithEvents btnBeginStepRunLight As System.Windows.Forms.Button
+    Friend WithEvents btnNextStepRunLight As System.Windows.Forms.Button
+    Friend WithEvents btnEndStepRunLight As System.Windows.Forms.Button
+    Friend WithEvents btnPlayStepRunLight As System.Windows.Forms.Button
+    Friend WithEvents btnStopStepRunLight As System.Windows.Forms.Button
+    Friend WithEvents lblStepRunLight As System.Windows.Forms.Label
+    Friend WithEvents sld1RunLight As InstrumentationLib.Slider
+    Friend WithEvents sld2RunLight As InstrumentationLib.Slider
+    Friend WithEvents sld3RunLight As InstrumentationLib.Slider
+    Friend WithEvents lbl8RunLight As System.Windows.Forms.Label
+    Friend WithEvents sld4RunLight As InstrumentationLib.Slider
+    Friend WithEvents lbl7RunLight As System.Windows.Forms.Label
+    Friend WithEvents sld5RunLight As InstrumentationLib.Slider
+    Friend WithEvents lbl6RunLight As System.Windows.Forms.Label
+    Friend WithEvents sld6RunLight As InstrumentationLib.Slider
+    Friend WithEvents lbl5RunLight As System.Windows.Forms.Label
+    Friend WithEvents sld7RunLight As InstrumentationLib.Slider
+    Friend WithEvents lbl4RunLight As System.Windows.Forms.Label
+    Friend WithEvents sld8RunLight As InstrumentationLib.Slider
+    Friend WithEvents lbl3RunLight As System.Windows.Forms.Label
+    Friend WithEvents lbl1RunLight As System.Windows.Forms.Label
+    Friend WithEvents lbl2RunLight As System.Windows.Forms.Label
+    Friend WithEvents btnRNDRunLight As System.Windows.Forms.Button
+    Friend WithEvents btnRotateRightRunLight As System.Windows.Forms.Button
+    Friend WithEvents btnRotateLeftRunLight As System.Windows.Forms.Button
+    Friend WithEvents btnCopyRunLight As System.Windows.Forms.Button
+    Friend WithEvents btnPasteRunLight As System.Windows.Forms.Button
+    Friend WithEvents btnMinus1RunLight As System.Windows.Forms.Button
+    Friend WithEvents btnMaxRunLight As System.Windows.Forms.Button
+    Friend WithEvents btnPlus1RunLight As System.Windows.Forms.Button
+    Friend WithEvents btnMinRunLight As System.Windows.Forms.Button
+    Friend WithEvents btnZentrRunLight As System.Windows.Forms.Button
+    Friend WithEvents btnLoadRunLight As System.Windows.Forms.Button
+    Friend WithEvents btnNewRunLight As System.Windows.Forms.Button
+    Friend WithEvents btnSaveRunLight As System.Windows.Forms.Button
+    Friend WithEvents btnStartPattern As System.Windows.Forms.Button
+    Friend WithEvents btnStopPattern As System.Windows.Forms.Button
+    Friend WithEvents TabPageEX3 As Dotnetrix.Controls.TabPageEX
+    Friend WithEvents grbEmpty As System.Windows.Forms.GroupBox
+    Friend WithEvents grbStepEeprom As System.Windows.Forms.GroupBox
+    Friend WithEvents btnMinusStepEeprom As System.Windows.Forms.Button
+    Friend WithEvents btnPlusStepEeprom As System.Windows.Forms.Button
+    Friend WithEvents sldTimerEeprom As InstrumentationLib.Slider
+    Friend WithEvents btnPrevStepEeprom As System.Windows.Forms.Button
+    Friend WithEvents btnBeginStepEeprom As System.Windows.Forms.Button
+    Friend WithEvents btnNextStepEeprom As System.Windows.Forms.Button
+    Friend WithEvents btnEndStepEeprom As System.Windows.Forms.Button
+    Friend WithEvents btnPlayStepEeprom As System.Windows.Forms.Button
+    Friend WithEvents btnStopStepEeprom As System.Windows.Forms.Button
+    Friend WithEvents lblStepEeprom As System.Windows.Forms.Label
+    Friend WithEvents grbLevelEeprom As System.Windows.Forms.GroupBox
+    Friend WithEvents sld1Eeprom As InstrumentationLib.Slider
+    Friend WithEvents sld2Eeprom As InstrumentationLib.Slider
+    Friend WithEvents sld3Eeprom As InstrumentationLib.Slider
+    Friend WithEvents lbl8Eeprom As System.Windows.Forms.Label
+    Friend WithEvents sld4Eeprom As InstrumentationLib.Slider
+    Friend WithEvents lbl7Eeprom As System.Windows.Forms.Label
+    Friend WithEvents sld5Eeprom As InstrumentationLib.Slider
+    Friend WithEvents lbl6Eeprom As System.Windows.Forms.Label
+    Friend WithEvents sld6Eeprom As InstrumentationLib.Slider
+    Friend WithEvents lbl5Eeprom As System.Windows.Forms.Label
+    Friend WithEvents sld7Eeprom As InstrumentationLib.Slider
+    Friend WithEvents lbl4Eeprom As System.Windows.Forms.Label
+    Friend WithEvents sld8Eeprom As InstrumentationLib.Slider
+    Friend WithEvents lbl3Eeprom As System.Windows.Forms.Label
+    Friend WithEvents lbl1Eeprom As System.Windows.Forms.Label
+    Friend WithEvents lbl2Eeprom As System.Windows.Forms.Label
+    Friend WithEvents grbBrightEeprom As System.Windows.Forms.GroupBox
+    Friend WithEvents btnRNDEeprom As System.Windows.Forms.Button
+    Friend WithEvents btnRotateRightEeprom As System.Windows.Forms.Button
+    Friend WithEvents btnRotateLeftEeprom As System.Windows.Forms.Button
+    Friend WithEvents btnCopyEeprom As System.Windows.Forms.Button
+    Friend WithEvents btnPasteEeprom As System.Windows.Forms.Button
+    Friend WithEvents btnMinus1Eeprom As System.Windows.Forms.Button
+    Friend WithEvents btnMaxEeprom As System.Windows.Forms.Button
+    Friend WithEvents btnPlus1Eeprom As System.Windows.Forms.Button
+    Friend WithEvents btnMinEeprom As System.Windows.Forms.Button
+    Friend WithEvents btnZentrEeprom As System.Windows.Forms.Button
+    Friend WithEvents grbEffectEeprom As System.Windows.Forms.GroupBox
+    Friend WithEvents lblEf3 As System.Windows.Forms.Label
+    Friend WithEvents lblEf2 As System.Windows.Forms.Label
+    Friend WithEvents lblEf1 As System.Windows.Forms.Label
+    Friend WithEvents cbEffect3 As InstrumentationLib._CheckBox
+    Friend WithEvents cbEffect2 As InstrumentationLib._CheckBox
+    Friend WithEvents cbEffect1 As InstrumentationLib._CheckBox
+    Friend WithEvents grbFileEeprom As System.Windows.Forms.GroupBox
+    Friend WithEvents prgbEeprom As System.Windows.Forms.ProgressBar
+    Friend WithEvents btnEepromToMega8 As System.Windows.Forms.Button
+    Friend WithEvents btnLoadEeprom As System.Windows.Forms.Button
+    Friend WithEvents btnNewEeprom As System.Windows.Forms.Button
+    Friend WithEvents btnSaveEeprom As System.Windows.Forms.Button
+    Friend WithEvents StatusStripMain As System.Windows.Forms.StatusStrip
+    Friend WithEvents rs232Connect As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lblEeprom As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lblNameEeprom As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lblRunLight As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lblNameRunLight As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lblPattern As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lblNamePattern As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ofdEeprom As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents sfdEeprom As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents MenuStripMain As System.Windows.Forms.MenuStrip
+    Friend WithEvents mnuHome As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuClose As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSetting As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cbAutostart As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cbRunString As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuIndikator As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cbIndikator As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents mnuRepeat As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cbRepeat As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents mnuToolTip As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cbToolTip As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents mnuComPort As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuWindowsSoundMixer As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSleepRunLight As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cbSleepRunLight As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents mnuSettings As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPause As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cbNoise As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents mnuTipIcon As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cbTipIcon As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents mnuHelp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuWWW As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAbout As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPress As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDoc As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents grbOutput As System.Windows.Forms.GroupBox
+    Friend WithEvents lblLed8 As System.Windows.Forms.Label
+    Friend WithEvents lblLed7 As System.Windows.Forms.Label
+    Friend WithEvents lblLed6 As System.Windows.Forms.Label
+    Friend WithEvents lblLed5 As System.Windows.Forms.Label
+    Friend WithEvents lblLed4 As System.Windows.Forms.Label
+    Friend WithEvents lblLed3 As System.Windows.Forms.Label
+    Friend WithEvents lblLed2 As System.Windows.Forms.Label
+    Friend WithEvents lblLed1 As System.Windows.Forms.Label
+    Friend WithEvents Led8 As InstrumentationLib.Led
+    Friend WithEvents Led7 As InstrumentationLib.Led
+    Friend WithEvents Led6 As InstrumentationLib.Led
+    Friend WithEvents Led5 As InstrumentationLib.Led
+    Friend WithEvents Led4 As InstrumentationLib.Led
+    Friend WithEvents Led3 As InstrumentationLib.Led
+    Friend WithEvents Led2 As InstrumentationLib.Led
+    Friend WithEvents Led1 As InstrumentationLib.Led
+    Friend WithEvents lblChannelAuto As System.Windows.Forms.Label
+    Friend WithEvents chbChannelAuto As InstrumentationLib._CheckBox
+    Friend WithEvents btnChannelDecrease As System.Windows.Forms.Button
+    Friend WithEvents btnChannelIncrease As System.Windows.Forms.Button
+    Friend WithEvents tmrRepeat As System.Windows.Forms.Timer
+    Friend WithEvents tmrStep As System.Windows.Forms.Timer
+    Friend WithEvents RunString1 As RunString
+    Friend WithEvents NotifyIcon As System.Windows.Forms.NotifyIcon
+    Friend WithEvents ContextMenuForIcon As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cmnuOpen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmnuExit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmnuTipIcon As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ccbTipIcon As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents grbChannel As System.Windows.Forms.GroupBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblVers As System.Windows.Forms.ToolStripStatusLabel
 End Class

@@ -2,6 +2,11 @@ Partial Public Class frmLight
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' Top of the master gauge's range: it starts at 50 with a scale interval of 10.
+    ''' </summary>
+    Private Const maxPeriodTimer As Integer = 100
+
+    ''' <summary>
     ''' Meters take levels from 0 to 255 on a log10 scale and hold the peak for 1000 ms. Only the
     ''' first LED group, with 15 LEDs, is used; the other two groups have a count of 0.
     ''' </summary>
@@ -74,8 +79,8 @@ Partial Public Class frmLight
         '
         'sld300Hz
         '
-        Me.sld300Hz.ActionClick = InstrumentationLib.Slider.TypActionClick.MoveToPoint
-        Me.sld300Hz.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Auto
+        Me.sld300Hz.ActionClick = InstrumentationLib.Slider.TypActionClick.ToPoint
+        Me.sld300Hz.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Slow
         Me.sld300Hz.Bright = 255
         Me.sld300Hz.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sld300Hz.CountStepLight = 10
@@ -109,7 +114,7 @@ Partial Public Class frmLight
         Me.sld300Hz.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Vertical
         Me.sld300Hz.RegHeight = 18
         Me.sld300Hz.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sld300Hz.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Solid
+        Me.sld300Hz.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.One
         Me.sld300Hz.RegWidth = 12
         Me.sld300Hz.RegWidthBorder = 1
         Me.sld300Hz.Size = New System.Drawing.Size(18, 74)
@@ -139,8 +144,8 @@ Partial Public Class frmLight
         '
         'sld150Hz
         '
-        Me.sld150Hz.ActionClick = InstrumentationLib.Slider.TypActionClick.MoveToPoint
-        Me.sld150Hz.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Auto
+        Me.sld150Hz.ActionClick = InstrumentationLib.Slider.TypActionClick.ToPoint
+        Me.sld150Hz.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Slow
         Me.sld150Hz.Bright = 255
         Me.sld150Hz.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sld150Hz.CountStepLight = 10
@@ -174,7 +179,7 @@ Partial Public Class frmLight
         Me.sld150Hz.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Vertical
         Me.sld150Hz.RegHeight = 18
         Me.sld150Hz.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sld150Hz.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Solid
+        Me.sld150Hz.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.One
         Me.sld150Hz.RegWidth = 12
         Me.sld150Hz.RegWidthBorder = 1
         Me.sld150Hz.Size = New System.Drawing.Size(18, 74)
@@ -191,8 +196,8 @@ Partial Public Class frmLight
         '
         'sld600Hz
         '
-        Me.sld600Hz.ActionClick = InstrumentationLib.Slider.TypActionClick.MoveToPoint
-        Me.sld600Hz.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Auto
+        Me.sld600Hz.ActionClick = InstrumentationLib.Slider.TypActionClick.ToPoint
+        Me.sld600Hz.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Slow
         Me.sld600Hz.Bright = 255
         Me.sld600Hz.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sld600Hz.CountStepLight = 10
@@ -226,7 +231,7 @@ Partial Public Class frmLight
         Me.sld600Hz.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Vertical
         Me.sld600Hz.RegHeight = 18
         Me.sld600Hz.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sld600Hz.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Solid
+        Me.sld600Hz.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.One
         Me.sld600Hz.RegWidth = 12
         Me.sld600Hz.RegWidthBorder = 1
         Me.sld600Hz.Size = New System.Drawing.Size(18, 74)
@@ -294,8 +299,8 @@ Partial Public Class frmLight
         '
         'sld1kHz2
         '
-        Me.sld1kHz2.ActionClick = InstrumentationLib.Slider.TypActionClick.MoveToPoint
-        Me.sld1kHz2.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Auto
+        Me.sld1kHz2.ActionClick = InstrumentationLib.Slider.TypActionClick.ToPoint
+        Me.sld1kHz2.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Slow
         Me.sld1kHz2.Bright = 255
         Me.sld1kHz2.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sld1kHz2.CountStepLight = 10
@@ -329,7 +334,7 @@ Partial Public Class frmLight
         Me.sld1kHz2.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Vertical
         Me.sld1kHz2.RegHeight = 18
         Me.sld1kHz2.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sld1kHz2.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Solid
+        Me.sld1kHz2.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.One
         Me.sld1kHz2.RegWidth = 12
         Me.sld1kHz2.RegWidthBorder = 1
         Me.sld1kHz2.Size = New System.Drawing.Size(18, 74)
@@ -397,8 +402,8 @@ Partial Public Class frmLight
         '
         'sld2kHz5
         '
-        Me.sld2kHz5.ActionClick = InstrumentationLib.Slider.TypActionClick.MoveToPoint
-        Me.sld2kHz5.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Auto
+        Me.sld2kHz5.ActionClick = InstrumentationLib.Slider.TypActionClick.ToPoint
+        Me.sld2kHz5.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Slow
         Me.sld2kHz5.Bright = 255
         Me.sld2kHz5.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sld2kHz5.CountStepLight = 10
@@ -432,7 +437,7 @@ Partial Public Class frmLight
         Me.sld2kHz5.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Vertical
         Me.sld2kHz5.RegHeight = 18
         Me.sld2kHz5.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sld2kHz5.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Solid
+        Me.sld2kHz5.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.One
         Me.sld2kHz5.RegWidth = 12
         Me.sld2kHz5.RegWidthBorder = 1
         Me.sld2kHz5.Size = New System.Drawing.Size(18, 74)
@@ -500,8 +505,8 @@ Partial Public Class frmLight
         '
         'sld5kHz0
         '
-        Me.sld5kHz0.ActionClick = InstrumentationLib.Slider.TypActionClick.MoveToPoint
-        Me.sld5kHz0.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Auto
+        Me.sld5kHz0.ActionClick = InstrumentationLib.Slider.TypActionClick.ToPoint
+        Me.sld5kHz0.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Slow
         Me.sld5kHz0.Bright = 255
         Me.sld5kHz0.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sld5kHz0.CountStepLight = 10
@@ -535,7 +540,7 @@ Partial Public Class frmLight
         Me.sld5kHz0.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Vertical
         Me.sld5kHz0.RegHeight = 18
         Me.sld5kHz0.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sld5kHz0.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Solid
+        Me.sld5kHz0.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.One
         Me.sld5kHz0.RegWidth = 12
         Me.sld5kHz0.RegWidthBorder = 1
         Me.sld5kHz0.Size = New System.Drawing.Size(18, 74)
@@ -641,8 +646,8 @@ Partial Public Class frmLight
         '
         'sld10kHz0
         '
-        Me.sld10kHz0.ActionClick = InstrumentationLib.Slider.TypActionClick.MoveToPoint
-        Me.sld10kHz0.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Auto
+        Me.sld10kHz0.ActionClick = InstrumentationLib.Slider.TypActionClick.ToPoint
+        Me.sld10kHz0.AutoMoving = InstrumentationLib.Slider.myAutoMoving.Slow
         Me.sld10kHz0.Bright = 255
         Me.sld10kHz0.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighSpeed
         Me.sld10kHz0.CountStepLight = 10
@@ -676,7 +681,7 @@ Partial Public Class frmLight
         Me.sld10kHz0.RegGradientStyle = InstrumentationLib.Slider.myGradientStyle.Vertical
         Me.sld10kHz0.RegHeight = 18
         Me.sld10kHz0.RegMediumLineColor = System.Drawing.Color.Gray
-        Me.sld10kHz0.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.Solid
+        Me.sld10kHz0.RegMediumLineStyle = InstrumentationLib.Slider.myRegMediumLineStyle.One
         Me.sld10kHz0.RegWidth = 12
         Me.sld10kHz0.RegWidthBorder = 1
         Me.sld10kHz0.Size = New System.Drawing.Size(18, 74)

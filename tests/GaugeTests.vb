@@ -1,0 +1,76 @@
+Public Class GaugeTests
+    ' At its designer size of 150 x 150 a new Gauge has its 90 wide knob at (30, 30) and a range of 0..100 in steps
+    ' of 1. With AngleRotateStart 45 the knob turns from 45 (bottom left) to 315 degrees.
+
+    Private Function NewGauge() As Gauge
+        Dim g As New Gauge()
+        g.Size = New Size(150, 150)
+        g.KnobRadius = 45
+        g.AngleRotateStart = 45
+        Return g
+    End Function
+
+    Private Function Knob(ByVal g As Gauge) As Control
+        Return g.Controls("Knob")
+    End Function
+
+    <Fact>
+    Public Sub DraggingTheKnobTurnsItToThePointer()
+        Dim g As Gauge = NewGauge()
+        ' Left of the centre is 90 degrees: 45 * 100 / 270 = 16.7, shown as 17.
+        Send(Knob(g), "OnMouseDown", Mouse(0, 45))
+        Assert.Equal(17.0, g.Value)
+        ' Straight up is 180 degrees, the middle of the range.
+        Send(Knob(g), "OnMouseMove", Mouse(45, 0))
+        Send(Knob(g), "OnMouseUp", Mouse(45, 0))
+        Assert.Equal(50.0, g.Value)
+        Assert.Equal("50", g.Controls("Label").Text)
+        ' Right of the centre is 270 degrees.
+        Send(Knob(g), "OnMouseDown", Mouse(90, 45))
+        Assert.Equal(83.0, g.Value)
+    End Sub
+
+    <Fact>
+    Public Sub WheelStepsByStepValueWhileThePointerIsOnTheKnob()
+        Dim g As Gauge = NewGauge()
+        g.StepValue = 5
+        g.Value = 50
+        Send(Knob(g), "OnMouseMove", Mouse(45, 45))
+        Send(Knob(g), "OnMouseWheel", Mouse(45, 45, 120))
+        Assert.Equal(55.0, g.Value)
+        Send(Knob(g), "OnMouseWheel", Mouse(45, 45, -120))
+        Assert.Equal(50.0, g.Value)
+        Send(Knob(g), "OnMouseLeave", EventArgs.Empty)
+        Send(Knob(g), "OnMouseWheel", Mouse(45, 45, 120))
+        Assert.Equal(50.0, g.Value)
+    End Sub
+
+    <Fact>
+    Public Sub ValueIsClampedToTheScale()
+        Dim g As Gauge = NewGauge()
+        g.Value = 150
+        Assert.Equal(100.0, g.Value)
+        g.Value = -5
+        Assert.Equal(0.0, g.Value)
+    End Sub
+
+    <Fact>
+    Public Sub KnobMarkerFollowsTheValue()
+        Dim g As Gauge = NewGauge()
+        g.MarkerWidth = 10
+        g.MarkerHeight = 10
+        g.MarkerPosition = 35
+        g.MarkerColor1 = Color.Red
+        g.MarkerColor2 = Color.Red
+        g.GradientColor1 = Color.Black
+        g.GradientColor2 = Color.Black
+        g.Value = 50
+        ' At 50 the marker stands above the centre of the knob, at 0 to its lower left.
+        Dim top As Bitmap = Painted(Knob(g))
+        Assert.Equal(Color.Red.ToArgb(), top.GetPixel(45, 10).ToArgb())
+        g.Value = 0
+        Dim low As Bitmap = Painted(Knob(g))
+        Assert.NotEqual(Color.Red.ToArgb(), low.GetPixel(45, 10).ToArgb())
+        Assert.Equal(Color.Red.ToArgb(), low.GetPixel(20, 70).ToArgb())
+    End Sub
+End Class
