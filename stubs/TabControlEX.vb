@@ -8,7 +8,7 @@ Namespace Dotnetrix.Controls
         Private mHotIndex As Integer = -1
 
         Public Sub New()
-            DrawMode = TabDrawMode.OwnerDrawFixed
+            SetStyle(ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw, True)
         End Sub
 
         Public Property TabColor As Color = SystemColors.Control
@@ -17,22 +17,28 @@ Namespace Dotnetrix.Controls
         Public Property FlatBorderColor As Color = SystemColors.ControlDark
         Public Property SelectedTabFontStyle As FontStyle = FontStyle.Regular
 
-        Protected Overrides Sub OnDrawItem(ByVal e As DrawItemEventArgs)
-            Dim r As Rectangle = GetTabRect(e.Index)
-            Dim back As Color = TabColor
-            Dim style As FontStyle = Font.Style
-            If e.Index = SelectedIndex Then
-                back = SelectedTabColor
-                style = SelectedTabFontStyle
-            ElseIf e.Index = mHotIndex Then
-                back = HotColor
-            End If
-            Using b As New SolidBrush(back), f As New Font(Font, style), p As New Pen(FlatBorderColor)
-                e.Graphics.FillRectangle(b, r)
-                e.Graphics.DrawRectangle(p, r.X, r.Y, r.Width - 1, r.Height - 1)
-                TextRenderer.DrawText(e.Graphics, TabPages(e.Index).Text, f, r, ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            Using p As New Pen(FlatBorderColor)
+                For i As Integer = 0 To TabCount - 1
+                    Dim r As Rectangle = GetTabRect(i)
+                    Dim back As Color = TabColor
+                    Dim style As FontStyle = Font.Style
+                    If i = SelectedIndex Then
+                        back = SelectedTabColor
+                        style = SelectedTabFontStyle
+                    ElseIf i = mHotIndex Then
+                        back = HotColor
+                    End If
+                    Using b As New SolidBrush(back), f As New Font(Font, style)
+                        e.Graphics.FillRectangle(b, r)
+                        e.Graphics.DrawRectangle(p, r.X, r.Y, r.Width - 1, r.Height - 1)
+                        TextRenderer.DrawText(e.Graphics, TabPages(i).Text, f, r, ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+                    End Using
+                Next
+                Dim page As Rectangle = DisplayRectangle
+                page.Inflate(1, 1)
+                e.Graphics.DrawRectangle(p, page.X, page.Y, page.Width - 1, page.Height - 1)
             End Using
-            MyBase.OnDrawItem(e)
         End Sub
 
         Protected Overrides Sub OnMouseMove(ByVal e As MouseEventArgs)
