@@ -54,8 +54,7 @@ Public Class GaugeTests
         Assert.Equal(0.0, g.Value)
     End Sub
 
-    <Fact>
-    Public Sub KnobMarkerFollowsTheValue()
+    Private Function RedMarkerGauge() As Gauge
         Dim g As Gauge = NewGauge()
         g.MarkerWidth = 10
         g.MarkerHeight = 10
@@ -64,6 +63,12 @@ Public Class GaugeTests
         g.MarkerColor2 = Color.Red
         g.GradientColor1 = Color.Black
         g.GradientColor2 = Color.Black
+        Return g
+    End Function
+
+    <Fact>
+    Public Sub KnobMarkerFollowsTheValue()
+        Dim g As Gauge = RedMarkerGauge()
         g.Value = 50
         ' At 50 the marker stands above the centre of the knob, at 0 to its lower left.
         Dim top As Bitmap = Painted(Knob(g))
@@ -72,5 +77,18 @@ Public Class GaugeTests
         Dim low As Bitmap = Painted(Knob(g))
         Assert.NotEqual(Color.Red.ToArgb(), low.GetPixel(45, 10).ToArgb())
         Assert.Equal(Color.Red.ToArgb(), low.GetPixel(20, 70).ToArgb())
+    End Sub
+
+    <Fact>
+    Public Sub MarkerLightsWhileThePointerIsOnTheKnob()
+        Dim g As Gauge = RedMarkerGauge()
+        g.Value = 50
+        g.MarkerLight = True
+        g.MarkerLightColor1 = Color.Lime
+        g.MarkerLightColor2 = Color.Lime
+        Send(Knob(g), "OnMouseMove", Mouse(45, 45))
+        Assert.Equal(Color.Lime.ToArgb(), Painted(Knob(g)).GetPixel(45, 10).ToArgb())
+        Send(Knob(g), "OnMouseLeave", EventArgs.Empty)
+        Assert.Equal(Color.Red.ToArgb(), Painted(Knob(g)).GetPixel(45, 10).ToArgb())
     End Sub
 End Class

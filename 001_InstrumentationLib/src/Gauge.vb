@@ -1341,6 +1341,8 @@ Partial Public Class Gauge
     Private Sub Knob_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Knob.MouseLeave
         MouseEnterControl = False
         RemoveHandler Knob.MouseWheel, AddressOf Knob_MouseWheel
+        ' The marker drops its light colours.
+        Knob.Invalidate()
         ' The fade back starts only with Light on and when it is not already fading back.
         If Not timer_CurrentValue = "sub" And Light Then
             timer_CurrentValue = "sub"
@@ -1360,6 +1362,8 @@ Partial Public Class Gauge
             ' entering. Adding it again would make each notch step several times. MouseLeave
             ' removes it.
             AddHandler Knob.MouseWheel, AddressOf Knob_MouseWheel
+            ' The marker takes its light colours.
+            Knob.Invalidate()
         End If
         MouseEnterControl = True
         If InMouseDown Then
