@@ -34,7 +34,7 @@ Partial Public Class Gauge
     ''' Once-only flag for KnobInitial.
     ''' </summary>
     Dim InMouseEnter As Boolean
-    Dim myKOEF As Double
+    Dim myKOEF As Double = 1
     Dim oldSizeW As Object, oldSizeH As Object
 
     Public Event ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
