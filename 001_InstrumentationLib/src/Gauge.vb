@@ -946,7 +946,7 @@ Partial Public Class Gauge
     ''' at the edge, GradationsGray is Vertical in the grey of each colour.
     ''' </summary>
     Private Function GradientBrush(ByVal path As Drawing2D.GraphicsPath, ByVal style As myGradientStyle, ByVal color1 As Color, ByVal color2 As Color) As Brush
-        Dim r As RectangleF = path.GetBounds
+        Dim mode As Drawing2D.LinearGradientMode = Drawing2D.LinearGradientMode.Vertical
         Select Case style
             Case myGradientStyle.Center
                 Dim b As New Drawing2D.PathGradientBrush(path)
@@ -954,16 +954,14 @@ Partial Public Class Gauge
                 b.SurroundColors = New Color() {color1}
                 Return b
             Case myGradientStyle.Horizontal
-                Dim b As New Drawing2D.LinearGradientBrush(r, color1, color2, Drawing2D.LinearGradientMode.Horizontal)
-                b.GammaCorrection = gamaSwitch
-                Return b
+                mode = Drawing2D.LinearGradientMode.Horizontal
             Case myGradientStyle.GradationsGray
                 Dim g1 As Integer = (CInt(color1.R) + color1.G + color1.B) \ 3
                 Dim g2 As Integer = (CInt(color2.R) + color2.G + color2.B) \ 3
                 color1 = Color.FromArgb(color1.A, g1, g1, g1)
                 color2 = Color.FromArgb(color2.A, g2, g2, g2)
         End Select
-        Dim v As New Drawing2D.LinearGradientBrush(r, color1, color2, Drawing2D.LinearGradientMode.Vertical)
+        Dim v As New Drawing2D.LinearGradientBrush(path.GetBounds, color1, color2, mode)
         v.GammaCorrection = gamaSwitch
         Return v
     End Function
