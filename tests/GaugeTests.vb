@@ -31,6 +31,33 @@ Public Class GaugeTests
     End Sub
 
     <Fact>
+    Public Sub DragFollowsTheKnobToTheEndsButNotAcrossTheDeadZone()
+        ' As in frmLight: the scale starts at 30 degrees before Value is set to 50.
+        Dim g As New Gauge()
+        g.Size = New Size(150, 150)
+        g.KnobRadius = 45
+        g.AngleRotateStart = 30
+        g.Value = 50
+        Send(Knob(g), "OnMouseDown", Mouse(45, 0))
+        ' Lower right is 311 degrees: 281 * 100 / 300 = 93.7, shown as 94.
+        Send(Knob(g), "OnMouseMove", Mouse(90, 45))
+        Send(Knob(g), "OnMouseMove", Mouse(85, 80))
+        Assert.Equal(94.0, g.Value)
+        ' Into the dead zone right of the bottom: the end of the scale.
+        Send(Knob(g), "OnMouseMove", Mouse(55, 90))
+        Assert.Equal(100.0, g.Value)
+        ' On across the bottom to the left end is refused, the marker stays at the end.
+        Send(Knob(g), "OnMouseMove", Mouse(35, 90))
+        Send(Knob(g), "OnMouseUp", Mouse(35, 90))
+        Assert.Equal(100.0, g.Value)
+        Assert.Equal(330, Member(g, "DefAngle"))
+        ' From the left of the centre into the dead zone left of the bottom: the start.
+        Send(Knob(g), "OnMouseDown", Mouse(0, 45))
+        Send(Knob(g), "OnMouseMove", Mouse(35, 90))
+        Assert.Equal(0.0, g.Value)
+    End Sub
+
+    <Fact>
     Public Sub WheelStepsByStepValueWhileThePointerIsOnTheKnob()
         Dim g As Gauge = NewGauge()
         g.StepValue = 5

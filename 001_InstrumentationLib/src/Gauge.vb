@@ -1422,6 +1422,7 @@ Partial Public Class Gauge
         ' While dragging, a jump of more than 180 degrees from AngleAnimation is refused and
         ' DefAngle is set back to it. On the first press any jump is allowed. A difference of
         ' exactly 180 during a drag matches neither branch and leaves Value unchanged.
+        ' AngleAnimation then follows the kept angle, so only a jump across the dead zone fails.
         If Math.Abs(AngleAnimation - DefAngle) > 180 And Not onMouseDown Then
             DefAngle = AngleAnimation
         ElseIf Math.Abs(AngleAnimation - DefAngle) < 180 Or onMouseDown Then
@@ -1447,7 +1448,7 @@ Partial Public Class Gauge
                     Value = max - Value
                 End If
             Else
-                If DefAngle > 360 - _AngleRotateStart And Not (Value = max) Then
+                If DefAngle >= 360 - _AngleRotateStart And Not (Value = max) Then
                     DefAngle = 360 - _AngleRotateStart
                     Knob.Invalidate()
                     Knob.Update()
@@ -1457,7 +1458,7 @@ Partial Public Class Gauge
                         Value = max
                     End If
                 End If
-                If DefAngle < _AngleRotateStart And Not (Value = min) Then
+                If DefAngle <= _AngleRotateStart And Not (Value = min) Then
                     DefAngle = _AngleRotateStart
                     Knob.Invalidate()
                     Knob.Update()
@@ -1469,6 +1470,7 @@ Partial Public Class Gauge
                 End If
             End If
         End If
+        AngleAnimation = DefAngle
         ' The Value setter skips the label while InMouseDown is set, so the label is refreshed
         ' here on every press and drag.
         Label.Text = _Value.ToString
