@@ -33,9 +33,7 @@ Public Class GaugeTests
     <Fact>
     Public Sub DragFollowsTheKnobToTheEndsButNotAcrossTheDeadZone()
         ' As in frmLight: the scale starts at 30 degrees before Value is set to 50.
-        Dim g As New Gauge()
-        g.Size = New Size(150, 150)
-        g.KnobRadius = 45
+        Dim g As Gauge = NewGauge()
         g.AngleRotateStart = 30
         g.Value = 50
         Send(Knob(g), "OnMouseDown", Mouse(45, 0))
