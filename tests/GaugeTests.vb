@@ -28,6 +28,27 @@ Public Class GaugeTests
         ' Right of the centre is 270 degrees.
         Send(Knob(g), "OnMouseDown", Mouse(90, 45))
         Assert.Equal(83.0, g.Value)
+        ' The centre pixel has no direction: the knob stays where it was.
+        Send(Knob(g), "OnMouseDown", Mouse(45, 45))
+        Assert.Equal(83.0, g.Value)
+    End Sub
+
+    <Fact>
+    Public Sub ReversedScaleRunsFromMaxToMin()
+        Dim g As Gauge = NewGauge()
+        g.ScaleMin = 20
+        g.ScaleReverse = True
+        ' Left of the centre maps to 45 * 80 / 270 + 20 = 33, mirrored to 100 + 20 - 33.
+        Send(Knob(g), "OnMouseDown", Mouse(0, 45))
+        Send(Knob(g), "OnMouseUp", Mouse(0, 45))
+        Assert.Equal(87.0, g.Value)
+        ' From code the knob goes back to the same side: (100 - 87) * 270 / 80 + 45 = 89.
+        g.Value = 87
+        Assert.Equal(89, Member(g, "DefAngle"))
+        ' At max the knob is at the start; a press into the dead zone at the far end gives min.
+        g.Value = 100
+        Send(Knob(g), "OnMouseDown", Mouse(55, 90))
+        Assert.Equal(20.0, g.Value)
     End Sub
 
     <Fact>
@@ -77,6 +98,20 @@ Public Class GaugeTests
         Assert.Equal(100.0, g.Value)
         g.Value = -5
         Assert.Equal(0.0, g.Value)
+    End Sub
+
+    <Fact>
+    Public Sub BrightnessShowsOnTheBackgroundRing()
+        Dim g As Gauge = NewGauge()
+        g.BkGdStyle = Gauge.myBkGdStyle.Style1
+        g.BkGdWidth = 150
+        g.BkGdHeight = 150
+        g.BkGdBorderWidth = 37
+        g.BkGdGrCol1 = Color.Black
+        g.BkGdGrCol2 = Color.Gray
+        Dim clear As Bitmap = Painted(g)
+        g.Bright = 255
+        Assert.False(SamePicture(clear, Painted(g)))
     End Sub
 
     Private Function RedMarkerGauge() As Gauge

@@ -93,5 +93,18 @@ Public Class SliderTests
         Assert.False(timer.Enabled)
         Assert.Equal(7, s.Value)
         Assert.Equal(90, Knob(s).Top)
+        ' One pixel below the knob's middle: the glide still takes a step, then the timer stops.
+        s = NewSlider()
+        s.Light = False
+        timer = CType(Member(s, "TimerLight"), Timer)
+        Send(Track(s), "OnMouseMove", Mouse(10, 76))
+        Send(Track(s), "OnClick", EventArgs.Empty)
+        ticks = 0
+        Do While timer.Enabled And ticks < 100
+            Send(timer, "OnTick", EventArgs.Empty)
+            ticks += 1
+        Loop
+        Assert.False(timer.Enabled)
+        Assert.Equal(66, Knob(s).Top)
     End Sub
 End Class

@@ -170,10 +170,13 @@ Partial Public Class Gauge
         End Get
         Set(ByVal Value As Integer)
             ' CByte throws outside 0 to 255. The brightness becomes the alpha of both background
-            ' colours, and the BkGd colour setters copy it at the time they run.
+            ' colours, and the BkGd colour setters copy it at the time they run. The painted
+            ' current colours are reset to them, as the BkGd colour setters do.
             _GaugeBright = CByte(Value)
             bkgdGR_Color1 = System.Drawing.Color.FromArgb(_GaugeBright, bkgdGR_Color1.R, bkgdGR_Color1.G, bkgdGR_Color1.B)
             bkgdGR_Color2 = System.Drawing.Color.FromArgb(_GaugeBright, bkgdGR_Color2.R, bkgdGR_Color2.G, bkgdGR_Color2.B)
+            bkgdGR_CurrentColor1 = bkgdGR_Color1
+            bkgdGR_CurrentColor2 = bkgdGR_Color2
             Me.Refresh()
         End Set
     End Property
@@ -400,6 +403,8 @@ Partial Public Class Gauge
         End Get
         Set(ByVal Value As Boolean)
             _ScaleReverse = Value
+            AngleActualityGotFromValue()
+            AngleAnimation = DefAngle
             Me.Refresh()
         End Set
     End Property
@@ -1073,14 +1078,20 @@ Partial Public Class Gauge
                 BackgroundInnerGradient_GraphicsPath_light.AddEllipse(New RectangleF((Me.Width / 2) - (BkGdWidth / 2) + (BkGdBorderWidth / 2) - 5, (Me.Height / 2) - (BkGdHeight / 2) + (BkGdBorderWidth / 2) - 5, BkGdWidth - BkGdBorderWidth + 10, BkGdHeight - BkGdBorderWidth + 10))
                 BackgroundInnerGradient_GraphicsPath_light.AddEllipse(New RectangleF((Me.Width / 2) - (BkGdWidth / 2) + (BkGdBorderWidth / 2), (Me.Height / 2) - (BkGdHeight / 2) + (BkGdBorderWidth / 2), BkGdWidth - BkGdBorderWidth, BkGdHeight - BkGdBorderWidth))
                 Dim gp_1_light As New Point(BackgroundInnerGradient_GraphicsPath_light.GetBounds.X, BackgroundInnerGradient_GraphicsPath_light.GetBounds.Y)
-                Dim gp_2_light As New Point(BackgroundInnerGradient_GraphicsPath_light.GetBounds.X + BackgroundInnerGradient_GraphicsPath_light.GetBounds.Width, BackgroundInnerGradient_GraphicsPath_light.GetBounds.Y + BackgroundInnerGradient_GraphicsPath_darn.GetBounds.Height)
+                Dim gp_2_light As New Point(BackgroundInnerGradient_GraphicsPath_light.GetBounds.X + BackgroundInnerGradient_GraphicsPath_light.GetBounds.Width, BackgroundInnerGradient_GraphicsPath_light.GetBounds.Y + BackgroundInnerGradient_GraphicsPath_light.GetBounds.Height)
                 Dim PathBrushLeftTop_light As New Drawing.Drawing2D.LinearGradientBrush(gp_1_light, gp_2_light, bkgdGR_CurrentColor1, bkgdGR_CurrentColor2)
                 PathBrushLeftTop_light.GammaCorrection = gamaSwitch
                 ' Filled in this order, so each later ring paints over the earlier ones.
                 graphic.FillPath(PathBrushLeftTop, BackgroundInnerGradient_GraphicsPath)
                 graphic.FillPath(PathBrushLeftTop_darn, BackgroundInnerGradient_GraphicsPath_darn)
                 graphic.FillPath(PathBrushLeftTop_light, BackgroundInnerGradient_GraphicsPath_light)
+                PathBrushLeftTop.Dispose()
+                PathBrushLeftTop_darn.Dispose()
+                PathBrushLeftTop_light.Dispose()
+                BackgroundInnerGradient_GraphicsPath_darn.Dispose()
+                BackgroundInnerGradient_GraphicsPath_light.Dispose()
         End Select
+        BackgroundInnerGradient_GraphicsPath.Dispose()
     End Sub
 #End Region
 
@@ -1095,7 +1106,7 @@ Partial Public Class Gauge
             Dim CalcSizeFont As Single
             ' AddString takes its size in pixels, so the point size is converted. At 96 dpi a 9 pt
             ' font gives 96 * 9 / 72 = 12.
-            CalcSizeFont = Me.CreateGraphics.DpiY * _Font.SizeInPoints / 72
+            CalcSizeFont = graphic.DpiY * _Font.SizeInPoints / 72
 
             Dim SideBuilder_graphicpath As New System.Drawing.Drawing2D.GraphicsPath()
 
@@ -1403,6 +1414,8 @@ Partial Public Class Gauge
         Dim yc As Object
         Dim xc As Object = Knob.Width / 2
         yc = Knob.Height / 2
+        ' The centre itself gives no direction, so a press or move there leaves the knob as it is.
+        If x = xc And y = yc Then Exit Sub
         ' The angle comes from angleGR, between the downward ray from the knob centre and the ray
         ' to the pointer. That angle only spans 0 to 180 and cannot tell left from right, so the
         ' next step mirrors the right half. The result is 0 at the bottom, 90 at the left, 180 at
@@ -1441,14 +1454,14 @@ Partial Public Class Gauge
                 ' DefAngle 180 give 135 * 100 / 270 + 0 = 50. One decimal is kept only when
                 ' ScaleInterval is below 1.
                 Value = Math.Round((DefAngle - _AngleRotateStart) * Math.Abs(max - min) / (360 - _AngleRotateStart * 2) + min, RoundDigits)
-                ' With ScaleReverse the value is mirrored as max - Value. This is a second
-                ' assignment, so ValueChanged fires twice for one move. Example: max 100 turns a
-                ' mapped 30 into 70.
+                ' With ScaleReverse the value is mirrored as max + min - Value. This is a second
+                ' assignment, so ValueChanged fires twice for one move. Example: min 20, max 100
+                ' turn a mapped 30 into 90.
                 If ScaleReverse Then
-                    Value = max - Value
+                    Value = max + min - Value
                 End If
             Else
-                If DefAngle >= 360 - _AngleRotateStart And Not (Value = max) Then
+                If DefAngle >= 360 - _AngleRotateStart And Not (Value = If(ScaleReverse, min, max)) Then
                     DefAngle = 360 - _AngleRotateStart
                     Knob.Invalidate()
                     Knob.Update()
@@ -1458,7 +1471,7 @@ Partial Public Class Gauge
                         Value = max
                     End If
                 End If
-                If DefAngle <= _AngleRotateStart And Not (Value = min) Then
+                If DefAngle <= _AngleRotateStart And Not (Value = If(ScaleReverse, max, min)) Then
                     DefAngle = _AngleRotateStart
                     Knob.Invalidate()
                     Knob.Update()
@@ -1479,10 +1492,10 @@ Partial Public Class Gauge
 
     Private Sub AngleActualityGotFromValue()
         ' Inverse of the map in MouseOnKnob. Example: Value 50, min 0, max 100 and
-        ' AngleRotateStart 45 give 50 * 270 / 100 + 45 = 180. The Double result is rounded into
-        ' the Integer DefAngle. With max equal to min the division is not finite and that
-        ' conversion throws.
-        DefAngle = (_Value - min) * (360 - _AngleRotateStart * 2) / Math.Abs(max - min) + _AngleRotateStart
+        ' AngleRotateStart 45 give 50 * 270 / 100 + 45 = 180. ScaleReverse counts from max, as
+        ' the mirror there does. The Double result is rounded into the Integer DefAngle. With
+        ' max equal to min the division is not finite and that conversion throws.
+        DefAngle = If(ScaleReverse, max - _Value, _Value - min) * (360 - _AngleRotateStart * 2) / Math.Abs(max - min) + _AngleRotateStart
     End Sub
 
     ''' <summary>

@@ -268,6 +268,7 @@ Public Class Led
          Me.Color1 = c.Color
 
       End If
+      c.Dispose()
    End Sub
 
    Private Sub resize_event(ByVal e As Object, ByVal g As EventArgs) Handles Me.Resize
@@ -286,6 +287,7 @@ Public Class Led
       ' Создаем объект класса Region, через который сообщим объекту
       ' Control необходимую форму
       Me.Region = New Region(mainRegion)
+      mainRegion.Dispose()
    End Sub
 #End Region
 #Region "Закрытые методы"
@@ -315,6 +317,9 @@ Public Class Led
       Dim k As Integer
       j = Me.Width - x * 2
       k = Me.Height - y * 2
+      ' The paths and brushes of the last recalculation are released before they are replaced.
+      If ledPath IsNot Nothing Then ledPath.Dispose()
+      If ledBrush IsNot Nothing Then ledBrush.Dispose()
       ledPath = New System.Drawing.Drawing2D.GraphicsPath
       ' With the default 30x30 size, two 2-pixel borders and z = 1, x = y = 3 and j = k = 24, so
       ' the LED ellipse is 23x23 at (3,3). The inner edge of border 2 is 21x21 at (4,4), so the
@@ -352,6 +357,8 @@ Public Class Led
       ''-----Create Border Sectors-----
       ''Border 1
       If (border1Width > 0) Then
+         If border1Path IsNot Nothing Then border1Path.Dispose()
+         If border1Brush IsNot Nothing Then border1Brush.Dispose()
          border1Path = New System.Drawing.Drawing2D.GraphicsPath
          border1Path.AddEllipse(0, 0, Me.ClientRectangle.Width - 1, Me.ClientRectangle.Height - 1)
          ' Both ellipses are in one path and the default Alternate fill mode is used, so only the
@@ -366,6 +373,8 @@ Public Class Led
       End If
       ''Border 2
       If (border2Width > 0) Then
+         If border2Path IsNot Nothing Then border2Path.Dispose()
+         If border2Brush IsNot Nothing Then border2Brush.Dispose()
          border2Path = New System.Drawing.Drawing2D.GraphicsPath
          border2Path.AddEllipse(border1Width, border1Width, Me.ClientRectangle.Width - (border1Width * 2) - 1, Me.ClientRectangle.Height - (border1Width * 2) - 1)
          border2Path.AddEllipse((border2Width + border1Width), (border2Width + border1Width), (Me.ClientRectangle.Width - (border1Width * 2) - (border2Width * 2) - 1), (Me.ClientRectangle.Height - (border1Width * 2) - (border2Width * 2) - 1))

@@ -1412,10 +1412,10 @@ Public Class Slider
                         If y_click_fon_current + mRegHeight > Me.Height - mLineOtstup Then
                             y_click_fon_current = Me.Height - mLineOtstup - mRegHeight
                         End If
-                        ' Distance to the target split into CountStepT parts. This shares
-                        ' TimerLight with the hover fade.
-                        step_y_fon = Math.Abs(Regulator.Location.Y - y_click_fon_current) / CountStepT
-                        TimerLight.Enabled = True
+                        ' Distance to the target split into CountStepT parts, rounded up so that
+                        ' a short glide still moves. This shares TimerLight with the hover fade.
+                        step_y_fon = Math.Ceiling(Math.Abs(Regulator.Location.Y - y_click_fon_current) / CountStepT)
+                        If step_y_fon > 0 Then TimerLight.Enabled = True
                 End Select
             Case TypActionClick.AddStep
                 ' A click below the knob's top edge increases Value, because values grow downward.
