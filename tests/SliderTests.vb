@@ -15,6 +15,15 @@ Public Class SliderTests
         Return s.Controls("PictureBox1")
     End Function
 
+    ' Ticks the timer as the message loop would, until it stops or 99 ticks have passed.
+    Private Sub TickUntilStopped(ByVal timer As Timer)
+        Dim ticks As Integer = 0
+        Do While timer.Enabled And ticks < 99
+            Send(timer, "OnTick", EventArgs.Empty)
+            ticks += 1
+        Loop
+    End Sub
+
     <Fact>
     Public Sub DraggingTheKnobSetsValueAndRaisesValueChanged()
         Dim s As Slider = NewSlider()
@@ -85,11 +94,7 @@ Public Class SliderTests
         Assert.True(timer.Enabled)
         Send(timer, "OnTick", EventArgs.Empty)
         Assert.Equal(6, s.Value)
-        Dim ticks As Integer = 1
-        Do While timer.Enabled And ticks < 100
-            Send(timer, "OnTick", EventArgs.Empty)
-            ticks += 1
-        Loop
+        TickUntilStopped(timer)
         Assert.False(timer.Enabled)
         Assert.Equal(7, s.Value)
         Assert.Equal(90, Knob(s).Top)
@@ -99,11 +104,7 @@ Public Class SliderTests
         timer = CType(Member(s, "TimerLight"), Timer)
         Send(Track(s), "OnMouseMove", Mouse(10, 76))
         Send(Track(s), "OnClick", EventArgs.Empty)
-        ticks = 0
-        Do While timer.Enabled And ticks < 100
-            Send(timer, "OnTick", EventArgs.Empty)
-            ticks += 1
-        Loop
+        TickUntilStopped(timer)
         Assert.False(timer.Enabled)
         Assert.Equal(66, Knob(s).Top)
     End Sub
