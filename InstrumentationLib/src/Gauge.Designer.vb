@@ -50,7 +50,7 @@ Partial Class Gauge
         Me.Label.Text = "100"
         Me.Label.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'Gauge2
+        'Gauge
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -58,7 +58,7 @@ Partial Class Gauge
         Me.Controls.Add(Me.Knob)
         Me.DoubleBuffered = True
         Me.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.Name = "Gauge2"
+        Me.Name = "Gauge"
         CType(Me.Knob, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 

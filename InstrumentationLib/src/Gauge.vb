@@ -25,7 +25,7 @@ Partial Public Class Gauge
     ''' <summary>
     ''' "add" while fading toward the light colours, "sub" while fading back, empty when idle.
     ''' </summary>
-    Dim timer_CurrentValue As String
+    Dim FadeDirection As String
 
     'Cursors
     Dim HandInitial As Cursor, HandAnim As Cursor
@@ -894,11 +894,11 @@ Partial Public Class Gauge
         g.SmoothingMode = SmoothingMode
     End Sub
 
-    Private Sub Gauge2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub Gauge_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         If Not InMouseEnter Then KnobInitial()
     End Sub
 
-    Private Sub Gauge2_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Resize
+    Private Sub Gauge_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Resize
         ' Keeps the control square. If the width differs from oldSizeW the height follows it,
         ' otherwise the width follows the height.
         If Me.Width <> Me.Height Then
@@ -912,7 +912,7 @@ Partial Public Class Gauge
         Draw_text()
     End Sub
 
-    Private Sub Gauge2_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+    Private Sub Gauge_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         '---------------------------------------------------------------------
         create_bkGd(e.Graphics)
         DrawScale(e.Graphics)
@@ -1117,8 +1117,7 @@ Partial Public Class Gauge
                     ' straight down, on the lower left. The sweep of 360 - 2 * AngleRotateStart
                     ' leaves the gap symmetric about the bottom.
                     SideBuilder_graphicpath.AddArc(CInt(Me.Width / 2) - ScaleRadius, CInt(Me.Height / 2) - ScaleRadius, ScaleRadius * 2, ScaleRadius * 2, 90 + AngleRotateStart, 360 - (AngleRotateStart * 2))
-                    Dim p, p2, a0, kx, Remainder, a_del
-                    Dim a_ As Int32
+                    Dim p, p2, a0, kx, a_del
                     Dim xc, yc
                     Dim Scale_style1CenterLine_coord() As System.Drawing.Point
                     p = ScaleRadius()
@@ -1128,14 +1127,12 @@ Partial Public Class Gauge
                     ' kx+1 of them. Example: min 0, max 100 and ScaleInterval 10 give kx 10 and 11
                     ' ticks.
                     kx = Math.Round(Math.Abs(max - min) / ScaleInterval)
-                    Remainder = Math.Abs(max - min) Mod ScaleInterval
-                    a_ = 0
                     ' Angle between ticks in radians. Example: AngleRotateStart 45 and kx 10 give
                     ' 270 / 10 = 27 degrees.
                     a_del = ((360 - AngleRotateStart * 2) / (kx)) * Math.PI / 180
                     xc = Me.Width / 2
                     yc = Me.Height / 2
-                    ReDim Scale_style1CenterLine_coord(kx * 2 + 1 + a_)
+                    ReDim Scale_style1CenterLine_coord(kx * 2 + 1)
                     Dim i As Integer
                     ' Each tick is a line from ScaleRadius out to ScaleRadius2. Points 2i and 2i+1
                     ' hold its two ends, which is why the array is sized kx*2+1. The cosine is
@@ -1180,22 +1177,18 @@ Partial Public Class Gauge
                             ' steps from drifting into labels like 0.30000000000000004. Since it
                             ' writes the counter, the loop continues from the rounded value.
                             c = Math.Round(c, 2)
-                            Dim str_c As New Double
-                            str_c = c
                             Dim SideBuilder_graphicpathLoc As New System.Drawing.Drawing2D.GraphicsPath
-                            SideBuilder_graphicpathLoc.AddString(str_c.ToString, _Font.FontFamily, _Font.Style, CalcSizeFont, New PointF(0, 0), StringFormat.GenericDefault)
+                            SideBuilder_graphicpathLoc.AddString(c.ToString, _Font.FontFamily, _Font.Style, CalcSizeFont, New PointF(0, 0), StringFormat.GenericDefault)
                             Dim myRect_Loc As System.Drawing.RectangleF = SideBuilder_graphicpathLoc.GetBounds
                             Dim SideBuilder_graphicpathLoc_DrawText As New System.Drawing.Drawing2D.GraphicsPath
-                            SideBuilder_graphicpathLoc_DrawText.AddString(str_c.ToString, _Font.FontFamily, _Font.Style, CalcSizeFont, New PointF((Me.Width / 2) - (myRect_Loc.Width / 2) - myRect_Loc.X, (Me.Height / 2) + ScaleRadiusText), StringFormat.GenericDefault)
+                            SideBuilder_graphicpathLoc_DrawText.AddString(c.ToString, _Font.FontFamily, _Font.Style, CalcSizeFont, New PointF((Me.Width / 2) - (myRect_Loc.Width / 2) - myRect_Loc.X, (Me.Height / 2) + ScaleRadiusText), StringFormat.GenericDefault)
                             ' Labels whose angle lies strictly between 180 and 360 degrees end up
                             ' in the upper half after the next rotation. They are first turned 180
                             ' degrees about their own middle so they are not drawn upside down.
                             If (a0 + n * a_del) * 180 / Math.PI > 180 And (a0 + n * a_del) * 180 / Math.PI < 360 Then
                                 Dim MatrixLoc As New Drawing2D.Matrix
-                                Dim degreeRotation
-                                degreeRotation = 180
                                 Dim RotatePoint As Object = New PointF(Me.Width / 2, (Me.Height / 2) + ScaleRadiusText + (myRect_Loc.Y) + (myRect_Loc.Height / 2))
-                                MatrixLoc.RotateAt(degreeRotation, RotatePoint)
+                                MatrixLoc.RotateAt(180, RotatePoint)
                                 SideBuilder_graphicpathLoc_DrawText.Transform(MatrixLoc)
                             End If
                             Dim MatrixLoc1 As New Drawing2D.Matrix
@@ -1222,20 +1215,17 @@ Partial Public Class Gauge
                     End If
                 Case myScaleStyle.Style2
                     SideBuilder_graphicpath.AddArc(CInt(Me.Width / 2) - ScaleRadius, CInt(Me.Height / 2) - ScaleRadius, ScaleRadius * 2, ScaleRadius * 2, 90 + AngleRotateStart, 360 - (AngleRotateStart * 2))
-                    Dim p, p2, a0, kx, Remainder, a_del
-                    Dim a_ As Int32
+                    Dim p, p2, a0, kx, a_del
                     Dim xc, yc
                     Dim Scale_style1CenterLine_coord() As System.Drawing.Point
                     p = ScaleRadius()
                     p2 = ScaleRadius2()
                     a0 = (AngleRotateStart + 90) * Math.PI / 180
                     kx = Math.Round(Math.Abs(max - min) / ScaleInterval)
-                    Remainder = Math.Abs(max - min) Mod ScaleInterval
-                    a_ = 0
                     a_del = ((360 - AngleRotateStart * 2) / (kx)) * Math.PI / 180
                     xc = Me.Width / 2
                     yc = Me.Height / 2
-                    ReDim Scale_style1CenterLine_coord(kx * 2 + 1 + a_)
+                    ReDim Scale_style1CenterLine_coord(kx * 2 + 1)
                     Dim i As Integer
                     For i = 0 To CInt(kx)
                         'i*2 - координаты Х
@@ -1353,8 +1343,8 @@ Partial Public Class Gauge
         ' The marker drops its light colours.
         Knob.Invalidate()
         ' The fade back starts only with Light on and when it is not already fading back.
-        If Not timer_CurrentValue = "sub" And Light Then
-            timer_CurrentValue = "sub"
+        If Not FadeDirection = "sub" And Light Then
+            FadeDirection = "sub"
             TimerLight.Enabled = True
         End If
 
@@ -1388,8 +1378,8 @@ Partial Public Class Gauge
         End If
         ' The fade toward the light colours starts once per hover. The check keeps repeated moves
         ' from restarting it.
-        If Not timer_CurrentValue = "add" And Light Then
-            timer_CurrentValue = "add"
+        If Not FadeDirection = "add" And Light Then
+            FadeDirection = "add"
             TimerLight.Enabled = True
         End If
     End Sub
@@ -1524,12 +1514,12 @@ Partial Public Class Gauge
     ''' <summary>
     ''' Each tick moves the background colours one step. "add" walks kol up to CountStepLight and
     ''' the light colours, and "sub" walks it back to 0 and the base colours. At either end the
-    ''' timer stops and timer_CurrentValue is cleared, so the next hover or leave can start it
+    ''' timer stops and FadeDirection is cleared, so the next hover or leave can start it
     ''' again.
     ''' </summary>
     Private Sub TimerLight_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TimerLight.Tick
         Dim B, G, R As Object
-        If timer_CurrentValue = "add" Then
+        If FadeDirection = "add" Then
             If kol < CountStepLight Then
                 kol = kol + 1
 
@@ -1541,25 +1531,23 @@ Partial Public Class Gauge
                 B = Int(bkgdGR_Color1.B) - DCH_Color1B * kol
                 ' The three-argument FromArgb sets alpha to 255, so the Bright alpha is not
                 ' carried into the animated colours.
-                Dim bkgdGR_Color1_new As System.Drawing.Color = System.Drawing.Color.FromArgb(R, G, B)
-                bkgdGR_CurrentColor1 = bkgdGR_Color1_new
+                bkgdGR_CurrentColor1 = System.Drawing.Color.FromArgb(R, G, B)
 
                 R = Int(bkgdGR_Color2.R) - DCH_Color2R * kol
                 G = Int(bkgdGR_Color2.G) - DCH_Color2G * kol
                 B = Int(bkgdGR_Color2.B) - DCH_Color2B * kol
-                Dim bkgdGR_Color2_new As System.Drawing.Color = System.Drawing.Color.FromArgb(R, G, B)
-                bkgdGR_CurrentColor2 = bkgdGR_Color2_new
+                bkgdGR_CurrentColor2 = System.Drawing.Color.FromArgb(R, G, B)
                 Me.Invalidate()
                 Me.Update()
             Else
 
-                timer_CurrentValue = String.Empty
+                FadeDirection = String.Empty
                 TimerLight.Enabled = False
             End If
         End If
         ' When "add" finishes above, the state is already empty, so this block does not run in the
         ' same tick.
-        If timer_CurrentValue = "sub" Then
+        If FadeDirection = "sub" Then
             If kol > 0 Then
                 kol = kol - 1
                 ' Counted from the light colour: light + delta * (CountStepLight - kol) reaches
@@ -1567,19 +1555,17 @@ Partial Public Class Gauge
                 R = Int(LightColor1.R) + DCH_Color1R * (CountStepLight - kol)
                 G = Int(LightColor1.G) + DCH_Color1G * (CountStepLight - kol)
                 B = Int(LightColor1.B) + DCH_Color1B * (CountStepLight - kol)
-                Dim bkgdGR_Color1_new As System.Drawing.Color = System.Drawing.Color.FromArgb(R, G, B)
-                bkgdGR_CurrentColor1 = bkgdGR_Color1_new
+                bkgdGR_CurrentColor1 = System.Drawing.Color.FromArgb(R, G, B)
 
                 R = Int(LightColor2.R) + DCH_Color2R * (CountStepLight - kol)
                 G = Int(LightColor2.G) + DCH_Color2G * (CountStepLight - kol)
                 B = Int(LightColor2.B) + DCH_Color2B * (CountStepLight - kol)
-                Dim bkgdGR_Color2_new As System.Drawing.Color = System.Drawing.Color.FromArgb(R, G, B)
-                bkgdGR_CurrentColor2 = bkgdGR_Color2_new
+                bkgdGR_CurrentColor2 = System.Drawing.Color.FromArgb(R, G, B)
                 Me.Invalidate()
                 Me.Update()
             Else
 
-                timer_CurrentValue = String.Empty
+                FadeDirection = String.Empty
                 TimerLight.Enabled = False
             End If
         End If
