@@ -112,7 +112,7 @@ Public Class Slider
     ''' <summary>
     ''' Fade direction: "stepPlus" toward the light colors, "stepMinus" back, empty when idle.
     ''' </summary>
-    Private MiSliderTypeClick As String
+    Private FadeDirection As String
 
     Public Shadows Event ValueChanged(ByVal sender As Object, ByVal e As EventArgs)
 
@@ -1108,8 +1108,8 @@ Public Class Slider
 
         ' MouseMove fires continuously, so the direction is switched, and the timer started, only
         ' on the first move after a leave.
-        If MiSliderTypeClick <> "stepPlus" And mLight = True Then
-            MiSliderTypeClick = "stepPlus"
+        If FadeDirection <> "stepPlus" And mLight = True Then
+            FadeDirection = "stepPlus"
             TimerLight.Enabled = True
         End If
     End Sub
@@ -1149,12 +1149,12 @@ Public Class Slider
         InRegY = e.Y
     End Sub
 
-    Private Sub enter_parent(ByVal sender As Object, ByVal e As System.EventArgs) Handles Regulator.MouseHover
+    Private Sub Regulator_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Regulator.MouseHover
         Vzaim = True
         Regulator.Refresh()
     End Sub
 
-    Private Sub out_parent(ByVal sender As Object, ByVal e As System.EventArgs) Handles Regulator.MouseLeave
+    Private Sub Regulator_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Regulator.MouseLeave
         Vzaim = False
         Regulator.Refresh()
     End Sub
@@ -1435,10 +1435,10 @@ Public Class Slider
     ''' Эффект при вхождении в элемент
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub timerNOR_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TimerLight.Tick
+    Private Sub TimerLight_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TimerLight.Tick
         Dim StepColor1_1, StepColor1_2, StepColor1_3, StepColor2_1, StepColor2_2, StepColor2_3 As Object
 
-        If MiSliderTypeClick = "stepPlus" Then
+        If FadeDirection = "stepPlus" Then
             ' Moves the track colors from the gradient colors toward the light colors, one step
             ' per tick. After N = CountStepLight ticks, G - (G - L) / N * N equals L exactly. The
             ' defaults give 25 steps at 10 ms, about a quarter second.
@@ -1449,40 +1449,36 @@ Public Class Slider
                 StepColor1_3 = Int(mGradientColor1.B) - StepDelta3 * iStepFon
                 ' The fade colors are always opaque. Fractional channel values are rounded when
                 ' converted to Integer.
-                Dim fromColor As Color = Color.FromArgb(StepColor1_1, StepColor1_2, StepColor1_3)
-                mGradientColor11 = fromColor
+                mGradientColor11 = Color.FromArgb(StepColor1_1, StepColor1_2, StepColor1_3)
                 StepColor2_1 = Int(mGradientColor2.R) - StepDelta11 * iStepFon
                 StepColor2_2 = Int(mGradientColor2.G) - StepDelta22 * iStepFon
                 StepColor2_3 = Int(mGradientColor2.B) - StepDelta33 * iStepFon
-                Dim toColor As Color = Color.FromArgb(StepColor2_1, StepColor2_2, StepColor2_3)
-                mGradientColor22 = toColor
+                mGradientColor22 = Color.FromArgb(StepColor2_1, StepColor2_2, StepColor2_3)
                 ' Update forces an immediate repaint so that each fade step is shown before the
                 ' next tick.
                 Me.Invalidate()
                 Me.Update()
             Else
-                MiSliderTypeClick = String.Empty
+                FadeDirection = String.Empty
                 TimerLight.Enabled = False
             End If
         End If
 
-        If MiSliderTypeClick = "stepMinus" Then
+        If FadeDirection = "stepMinus" Then
             If iStepFon > 0 Then
                 iStepFon = iStepFon - 1
                 StepColor1_1 = Int(mLightColor1.R) + StepDelta1 * (mCountStepLight - iStepFon)
                 StepColor1_2 = Int(mLightColor1.G) + StepDelta2 * (mCountStepLight - iStepFon)
                 StepColor1_3 = Int(mLightColor1.B) + StepDelta3 * (mCountStepLight - iStepFon)
-                Dim fromColor As Color = Color.FromArgb(StepColor1_1, StepColor1_2, StepColor1_3)
-                mGradientColor11 = fromColor
+                mGradientColor11 = Color.FromArgb(StepColor1_1, StepColor1_2, StepColor1_3)
                 StepColor2_1 = Int(mLightColor2.R) + StepDelta11 * (mCountStepLight - iStepFon)
                 StepColor2_2 = Int(mLightColor2.G) + StepDelta22 * (mCountStepLight - iStepFon)
                 StepColor2_3 = Int(mLightColor2.B) + StepDelta33 * (mCountStepLight - iStepFon)
-                Dim toColor As Color = Color.FromArgb(StepColor2_1, StepColor2_2, StepColor2_3)
-                mGradientColor22 = toColor
+                mGradientColor22 = Color.FromArgb(StepColor2_1, StepColor2_2, StepColor2_3)
                 Me.Invalidate()
                 Me.Update()
             Else
-                MiSliderTypeClick = String.Empty
+                FadeDirection = String.Empty
                 TimerLight.Enabled = False
             End If
         End If
@@ -1500,7 +1496,7 @@ Public Class Slider
             End If
             Regulator.Location = New Point(Regulator.Location.X, nY)
             edit_Value(nY)
-            TimerLight.Enabled = step_y_fon > 0 Or MiSliderTypeClick <> String.Empty
+            TimerLight.Enabled = step_y_fon > 0 Or FadeDirection <> String.Empty
         End If
     End Sub
 
@@ -1533,8 +1529,8 @@ Public Class Slider
     ''' <remarks></remarks>
     Private Sub control_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox1.MouseLeave
         bl_fonShkal = False
-        If MiSliderTypeClick <> "stepMinus" And mLight = True Then
-            MiSliderTypeClick = "stepMinus"
+        If FadeDirection <> "stepMinus" And mLight = True Then
+            FadeDirection = "stepMinus"
             TimerLight.Enabled = True
         End If
     End Sub
@@ -1556,7 +1552,7 @@ Public Class Slider
 
     End Sub
 
-    Private Sub TypeValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Regulator.Click
+    Private Sub Regulator_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Regulator.Click
 
     End Sub
 End Class
