@@ -112,7 +112,7 @@ Public Class Led
    End Property
    Public Property Bright() As Integer
       Get
-         Return CInt(brightValue)
+         Return brightValue
       End Get
       Set(ByVal v As Integer)
          ' CByte throws OverflowException for values outside 0 to 255.
@@ -259,7 +259,7 @@ Public Class Led
    End Sub
 #End Region
 #Region "События"
-   Private Sub click_event(ByVal e As Object, ByVal g As EventArgs) Handles Me.Click
+   Private Sub click_event(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Click
       Dim c As New ColorDialog
       c.Color = color1Value
       ' If the dialog is cancelled, the colour is unchanged. Setting Color1 through the property
@@ -271,7 +271,7 @@ Public Class Led
       c.Dispose()
    End Sub
 
-   Private Sub resize_event(ByVal e As Object, ByVal g As EventArgs) Handles Me.Resize
+   Private Sub resize_event(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Resize
       Call Me.recalc_value()
       If (Me.ClientRectangle.Width <= Me.ClientRectangle.Height) Then
          ' The smaller side sets the scale. For example, a 60x90 control gives 60 / 30 = 2, so the
@@ -313,45 +313,45 @@ Public Class Led
       ' recalculates.
       Dim x As Integer = border1Width + border2Width - z
       Dim y As Integer = border1Width + border2Width - z
-      Dim j As Integer
-      Dim k As Integer
-      j = Me.Width - x * 2
-      k = Me.Height - y * 2
+      Dim ledWidth As Integer
+      Dim ledHeight As Integer
+      ledWidth = Me.Width - x * 2
+      ledHeight = Me.Height - y * 2
       ' The paths and brushes of the last recalculation are released before they are replaced.
       If ledPath IsNot Nothing Then ledPath.Dispose()
       If ledBrush IsNot Nothing Then ledBrush.Dispose()
       ledPath = New System.Drawing.Drawing2D.GraphicsPath
-      ' With the default 30x30 size, two 2-pixel borders and z = 1, x = y = 3 and j = k = 24, so
-      ' the LED ellipse is 23x23 at (3,3). The inner edge of border 2 is 21x21 at (4,4), so the
-      ' LED runs one pixel under the ring and no gap shows between them.
-      ledPath.AddEllipse(New System.Drawing.Rectangle(x, y, j - 1, k - 1))
+      ' With the default 30x30 size, two 2-pixel borders and z = 1, x = y = 3 and ledWidth =
+      ' ledHeight = 24, so the LED ellipse is 23x23 at (3,3). The inner edge of border 2 is 21x21
+      ' at (4,4), so the LED runs one pixel under the ring and no gap shows between them.
+      ledPath.AddEllipse(New System.Drawing.Rectangle(x, y, ledWidth - 1, ledHeight - 1))
       ledBrush = New System.Drawing.Drawing2D.PathGradientBrush(ledPath)
       Select Case Me.alignGradientValue
          Case myAlignGradient.Bottom
-            ' The gradient centre sits at halves or thirds of the LED box. For j = 24 and x = 3:
+            ' The gradient centre sits at halves or thirds of the LED box. With ledWidth 24 and x 3,
             ' Left gives 8 + 3 = 11, Center gives 12 + 3 = 15, and Right gives 24 - 8 + 3 = 19.
-            ledBrush.CenterPoint = New System.Drawing.PointF(CSng(CInt(System.Math.Round(CDbl((j / 2.0)))) + x), CSng((((k - CInt(System.Math.Round(CDbl((k / 3.0))))) + y))))
+            ledBrush.CenterPoint = New System.Drawing.PointF(CInt(System.Math.Round(ledWidth / 2)) + x, ledHeight - CInt(System.Math.Round(ledHeight / 3)) + y)
          Case myAlignGradient.Center
-            ledBrush.CenterPoint = New System.Drawing.PointF(CSng(CInt(System.Math.Round(CDbl((j / 2.0)))) + x), CSng((CInt(System.Math.Round(CDbl((k / 2.0)))) + y)))
+            ledBrush.CenterPoint = New System.Drawing.PointF(CInt(System.Math.Round(ledWidth / 2)) + x, CInt(System.Math.Round(ledHeight / 2)) + y)
          Case myAlignGradient.Left
-            ledBrush.CenterPoint = New System.Drawing.PointF(CSng(CInt(System.Math.Round(CDbl((j / 3.0)))) + x), CSng((CInt(System.Math.Round(CDbl((k / 2.0)))) + y)))
+            ledBrush.CenterPoint = New System.Drawing.PointF(CInt(System.Math.Round(ledWidth / 3)) + x, CInt(System.Math.Round(ledHeight / 2)) + y)
          Case myAlignGradient.LeftLower
-            ledBrush.CenterPoint = New System.Drawing.PointF(CSng(CInt(System.Math.Round(CDbl((j / 3.0)))) + x), CSng(k - CInt(System.Math.Round(CDbl((k / 3.0)))) + y))
+            ledBrush.CenterPoint = New System.Drawing.PointF(CInt(System.Math.Round(ledWidth / 3)) + x, ledHeight - CInt(System.Math.Round(ledHeight / 3)) + y)
          Case myAlignGradient.LeftUpper
-            ledBrush.CenterPoint = New System.Drawing.PointF(CSng(CInt(System.Math.Round(CDbl((j / 3.0)))) + x), CSng(CInt(System.Math.Round(CDbl((k / 3.0)))) + y))
+            ledBrush.CenterPoint = New System.Drawing.PointF(CInt(System.Math.Round(ledWidth / 3)) + x, CInt(System.Math.Round(ledHeight / 3)) + y)
          Case myAlignGradient.Right
-            ledBrush.CenterPoint = New System.Drawing.PointF(CSng(j - CInt(System.Math.Round(CDbl((j / 3.0)))) + x), CSng(CInt(System.Math.Round(CDbl((k / 2.0)))) + y))
+            ledBrush.CenterPoint = New System.Drawing.PointF(ledWidth - CInt(System.Math.Round(ledWidth / 3)) + x, CInt(System.Math.Round(ledHeight / 2)) + y)
          Case myAlignGradient.RightLower
-            ledBrush.CenterPoint = New System.Drawing.PointF(CSng(j - CInt(System.Math.Round(CDbl((j / 3.0)))) + x), CSng(k - CInt(System.Math.Round(CDbl((k / 3.0)))) + y))
+            ledBrush.CenterPoint = New System.Drawing.PointF(ledWidth - CInt(System.Math.Round(ledWidth / 3)) + x, ledHeight - CInt(System.Math.Round(ledHeight / 3)) + y)
          Case myAlignGradient.RightUpper
-            ledBrush.CenterPoint = New System.Drawing.PointF(CSng(j - CInt(System.Math.Round(CDbl((j / 3.0)))) + x), CSng(CInt(System.Math.Round(CDbl((k / 3.0)))) + y))
+            ledBrush.CenterPoint = New System.Drawing.PointF(ledWidth - CInt(System.Math.Round(ledWidth / 3)) + x, CInt(System.Math.Round(ledHeight / 3)) + y)
          Case myAlignGradient.Top
-            ledBrush.CenterPoint = New System.Drawing.PointF(CSng(CInt(System.Math.Round(CDbl((j / 2.0)))) + x), CSng(CInt(System.Math.Round(CDbl((k / 3.0)))) + y))
+            ledBrush.CenterPoint = New System.Drawing.PointF(CInt(System.Math.Round(ledWidth / 2)) + x, CInt(System.Math.Round(ledHeight / 3)) + y)
       End Select
       ledBrush.CenterColor = Me.Color2
       ' Bright becomes the alpha of the edge colour, and Color1's own alpha is discarded. A lower
       ' Bright lets the background show through toward the rim.
-      cs = New Color() {Color.FromArgb(CInt(Me.brightValue), Me.color1Value.R, Me.color1Value.G, Me.color1Value.B)}
+      cs = New Color() {Color.FromArgb(Me.brightValue, Me.color1Value.R, Me.color1Value.G, Me.color1Value.B)}
       ledBrush.SurroundColors = cs
       ''
       ''-----Create Border Sectors-----
