@@ -33,7 +33,7 @@ Partial Public Class Gauge
     ''' <summary>
     ''' Once-only flag for KnobInitial.
     ''' </summary>
-    Dim InMouseEnter As Boolean
+    Dim KnobInitialized As Boolean
     Dim myKOEF As Double = 1
     Dim oldSizeW As Object, oldSizeH As Object
 
@@ -874,11 +874,11 @@ Partial Public Class Gauge
 #Region "Knob_MouseMouseUpMouseMove"
 
     ''' <summary>
-    ''' Runs once, guarded by InMouseEnter, from Load or the first Resize. It takes the knob radius
-    ''' from the designer size and syncs the angle and the label to Value.
+    ''' Runs once, guarded by KnobInitialized, from Load or the first Resize. It takes the knob
+    ''' radius from the designer size and syncs the angle and the label to Value.
     ''' </summary>
     Private Sub KnobInitial()
-        InMouseEnter = True
+        KnobInitialized = True
         _KnobRadius = Knob.Width / 2
         AngleActualityGotFromValue()
         AngleAnimation = DefAngle
@@ -895,7 +895,7 @@ Partial Public Class Gauge
     End Sub
 
     Private Sub Gauge_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        If Not InMouseEnter Then KnobInitial()
+        If Not KnobInitialized Then KnobInitial()
     End Sub
 
     Private Sub Gauge_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Resize
@@ -908,7 +908,7 @@ Partial Public Class Gauge
                 Me.Width = Me.Height
             End If
         End If
-        If Not InMouseEnter Then KnobInitial()
+        If Not KnobInitialized Then KnobInitial()
         Draw_text()
     End Sub
 
