@@ -947,17 +947,19 @@ Partial Public Class Gauge
     End Sub
 
     ''' <summary>
-    ''' Brush for the knob, the cap and the marker. Center runs from Color2 in the middle to Color1
-    ''' at the edge, GradationsGray is Vertical in the grey of each colour.
+    ''' Fills the knob, the cap or the marker and releases the brush. Center runs from Color2 in the
+    ''' middle to Color1 at the edge, GradationsGray is Vertical in the grey of each colour.
     ''' </summary>
-    Private Function GradientBrush(ByVal path As Drawing2D.GraphicsPath, ByVal style As myGradientStyle, ByVal color1 As Color, ByVal color2 As Color) As Brush
+    Private Sub FillGradient(ByVal G As Graphics, ByVal path As Drawing2D.GraphicsPath, ByVal style As myGradientStyle, ByVal color1 As Color, ByVal color2 As Color)
         Dim mode As Drawing2D.LinearGradientMode = Drawing2D.LinearGradientMode.Vertical
         Select Case style
             Case myGradientStyle.Center
-                Dim b As New Drawing2D.PathGradientBrush(path)
-                b.CenterColor = color2
-                b.SurroundColors = New Color() {color1}
-                Return b
+                Using b As New Drawing2D.PathGradientBrush(path)
+                    b.CenterColor = color2
+                    b.SurroundColors = New Color() {color1}
+                    G.FillPath(b, path)
+                End Using
+                Return
             Case myGradientStyle.Horizontal
                 mode = Drawing2D.LinearGradientMode.Horizontal
             Case myGradientStyle.GradationsGray
@@ -966,10 +968,11 @@ Partial Public Class Gauge
                 color1 = Color.FromArgb(color1.A, g1, g1, g1)
                 color2 = Color.FromArgb(color2.A, g2, g2, g2)
         End Select
-        Dim v As New Drawing2D.LinearGradientBrush(path.GetBounds, color1, color2, mode)
-        v.GammaCorrection = gamaSwitch
-        Return v
-    End Function
+        Using v As New Drawing2D.LinearGradientBrush(path.GetBounds, color1, color2, mode)
+            v.GammaCorrection = gamaSwitch
+            G.FillPath(v, path)
+        End Using
+    End Sub
 
     Private Sub create_Knob(ByVal G As Graphics)
         SetQualitySettings(G)
@@ -983,12 +986,12 @@ Partial Public Class Gauge
             Knob.Region = New Region(clip)
         End If
         If KnobVisibleStyle <> myKnobVisibleStyle.Cap Then
-            G.FillPath(GradientBrush(knobPath, KnobGradientStyle, GradientColor1, GradientColor2), knobPath)
+            FillGradient(G, knobPath, KnobGradientStyle, GradientColor1, GradientColor2)
             ' Style1 adds a bevel: an inner ring at nine tenths with the gradient reversed.
             If KnobStyle = myKnobStyle.Style1 Then
                 Dim bevel As New Drawing2D.GraphicsPath
                 bevel.AddEllipse(d * 0.05F, d * 0.05F, d * 0.9F - 1, d * 0.9F - 1)
-                G.FillPath(GradientBrush(bevel, KnobGradientStyle, GradientColor2, GradientColor1), bevel)
+                FillGradient(G, bevel, KnobGradientStyle, GradientColor2, GradientColor1)
             End If
             If KnobDrawContur Then G.DrawPath(New Pen(KnobDrawColor), knobPath)
         End If
@@ -996,7 +999,7 @@ Partial Public Class Gauge
             Dim c As Single = d / 2
             Dim capPath As New Drawing2D.GraphicsPath
             capPath.AddEllipse(c - CapRadius, c - CapRadius, CapRadius * 2, CapRadius * 2)
-            G.FillPath(GradientBrush(capPath, CapGradientStyle, GradientColor2, GradientColor1), capPath)
+            FillGradient(G, capPath, CapGradientStyle, GradientColor2, GradientColor1)
             Dim glint As New SolidBrush(Color.FromArgb(60, Color.White))
             If CapReflection = myCapReflection.Blik Then
                 G.FillEllipse(glint, c - CapRadius * 0.7F, c - CapRadius * 0.8F, CapRadius * 0.9F, CapRadius * 0.6F)
@@ -1035,7 +1038,7 @@ Partial Public Class Gauge
         m.Translate(d / 2 - MarkerPosition * Math.Sin(a), d / 2 + MarkerPosition * Math.Cos(a))
         m.Rotate(DefAngle)
         G.Transform = m
-        G.FillPath(GradientBrush(markerPath, MarkerGradientStyle, color1, color2), markerPath)
+        FillGradient(G, markerPath, MarkerGradientStyle, color1, color2)
         If MarkerStyle = myMarkerStyle.Style1 Then G.DrawPath(New Pen(color2), markerPath)
         G.ResetTransform()
     End Sub
